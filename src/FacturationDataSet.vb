@@ -1,0 +1,4 @@
+Partial Class FacturationDataSet
+
+
+End Class
