@@ -1,0 +1,3 @@
+Module Module1
+    Public username As String
+End Module

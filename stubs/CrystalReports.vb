@@ -1,0 +1,69 @@
+' Stand-in for Crystal Reports (CrystalDecisions.*), a report renderer that is not rebuilt here:
+' a report document keeps the data and the parameters it is given, and the viewer shows them as
+' plain text, each parameter and then each table's rows.
+Imports System.Text
+
+Namespace CrystalDecisions.CrystalReports.Engine
+    Public Class ReportDocument
+        Public ReadOnly Property Parameters As New Dictionary(Of String, Object)
+        Public Property DataSource As DataSet
+
+        Public Sub SetDataSource(dataSet As DataSet)
+            DataSource = dataSet
+        End Sub
+
+        Public Sub SetParameterValue(name As String, value As Object)
+            Parameters(name) = value
+        End Sub
+
+        Public Overrides Function ToString() As String
+            Dim text As New StringBuilder(Me.GetType().Name & Environment.NewLine)
+            For Each parameter In Parameters
+                text.AppendLine(parameter.Key & ": " & Convert.ToString(parameter.Value))
+            Next
+            If DataSource IsNot Nothing Then
+                For Each table As DataTable In DataSource.Tables
+                    text.AppendLine("[" & table.TableName & "]")
+                    For Each row As DataRow In table.Rows
+                        text.AppendLine(String.Join(" | ", row.ItemArray))
+                    Next
+                Next
+            End If
+            Return text.ToString()
+        End Function
+    End Class
+End Namespace
+
+Namespace CrystalDecisions.Windows.Forms
+    Public Enum ToolPanelViewType
+        None
+    End Enum
+
+    Public Class CrystalReportViewer
+        Inherits TextBox
+        Private _reportSource As Object
+
+        Public Sub New()
+            Multiline = True
+            [ReadOnly] = True
+            ScrollBars = ScrollBars.Both
+        End Sub
+
+        Public Property ActiveViewIndex As Integer
+        Public Property ShowGroupTreeButton As Boolean
+        Public Property ToolPanelView As ToolPanelViewType
+
+        Public Property ReportSource As Object
+            Get
+                Return _reportSource
+            End Get
+            Set(value As Object)
+                _reportSource = value
+                Text = Convert.ToString(value)
+            End Set
+        End Property
+
+        Public Sub Zoom(percent As Integer)
+        End Sub
+    End Class
+End Namespace
