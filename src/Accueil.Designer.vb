@@ -43,6 +43,7 @@ Partial Class Accueil
         Me.BackupEtRéstorationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuiterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParametresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ModifierToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacturesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -186,10 +187,16 @@ Partial Class Accueil
         '
         'ParametresToolStripMenuItem
         '
-        Me.ParametresToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModifierToolStripMenuItem, Me.FacturesToolStripMenuItem1})
+        Me.ParametresToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModifierToolStripMenuItem, Me.FacturesToolStripMenuItem1, Me.BackupToolStripMenuItem})
         Me.ParametresToolStripMenuItem.Name = "ParametresToolStripMenuItem"
         Me.ParametresToolStripMenuItem.Size = New System.Drawing.Size(95, 22)
         Me.ParametresToolStripMenuItem.Text = "Paramètres"
+        '
+        'BackupToolStripMenuItem
+        '
+        Me.BackupToolStripMenuItem.Name = "BackupToolStripMenuItem"
+        Me.BackupToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
+        Me.BackupToolStripMenuItem.Text = "Backup"
         '
         'ModifierToolStripMenuItem
         '
@@ -240,6 +247,7 @@ Partial Class Accueil
     Friend WithEvents RechercherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClientsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParametresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ModifierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents Lb_Utilisateur As System.Windows.Forms.ToolStripLabel

@@ -65,7 +65,7 @@ Public Class Accueil
 
         End If
 
-        System.Diagnostics.Process.Start("http://vendor.example/")
+        System.Diagnostics.Process.Start("xdg-open", "http://vendor.example/")
         WebBrowser2.Navigate("https://www.youtube.com/channel/VENDOR_CHANNEL_ID")
         WebBrowser1.ScriptErrorsSuppressed = True
         WebBrowser2.ScriptErrorsSuppressed = True
@@ -100,7 +100,7 @@ Public Class Accueil
 
     End Sub
 
-    Private Sub BackupToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BackupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackupToolStripMenuItem.Click
         WebBrowser1.Visible = False
         WebBrowser2.Visible = False
         ParamBackup.MdiParent = Me
@@ -117,7 +117,7 @@ Public Class Accueil
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
-        System.Diagnostics.Process.Start("https://www.youtube.com/channel/VENDOR_CHANNEL_ID")
+        System.Diagnostics.Process.Start("xdg-open", "https://www.youtube.com/channel/VENDOR_CHANNEL_ID")
     End Sub
 
     Private Sub NouveauToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles NouveauToolStripMenuItem1.Click

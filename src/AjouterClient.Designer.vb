@@ -50,9 +50,9 @@ Partial Class AjouterClient
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
-        Me.FacturationDataSet1 = New Facturation.FacturationDataSet1()
+        Me.FacturationDataSet1 = New Facturation.FacturationDataSet()
         Me.ClientBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.ClientTableAdapter = New Facturation.FacturationDataSet1TableAdapters.ClientTableAdapter()
+        Me.ClientTableAdapter = New Facturation.FacturationDataSetTableAdapters.ClientTableAdapter()
         Me.IdDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.RSDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.AddresseDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -464,9 +464,9 @@ Partial Class AjouterClient
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
-    Friend WithEvents FacturationDataSet1 As Facturation.FacturationDataSet1
+    Friend WithEvents FacturationDataSet1 As Facturation.FacturationDataSet
     Friend WithEvents ClientBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ClientTableAdapter As Facturation.FacturationDataSet1TableAdapters.ClientTableAdapter
+    Friend WithEvents ClientTableAdapter As Facturation.FacturationDataSetTableAdapters.ClientTableAdapter
     Friend WithEvents IdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents RSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents AddresseDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -171,16 +171,16 @@ Public Class BonPourAr
             ' repeated in Bt_ipm_Click, and the two must stay in step.
             If (My.Settings.currency = "دينار") Then
                 Dim greordernumber As New NumberToWords
-                CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+                CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
             ElseIf My.Settings.currency = "جنيه" Then
                 Dim greordernumber As New nbtolaterDj
-                CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+                CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
             ElseIf My.Settings.currency = "درهم" Then
                 Dim greordernumber As New nbtolaterder
-                CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+                CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
             ElseIf My.Settings.currency = "ريـال" Then
                 Dim greordernumber As New nbtolaterRial
-                CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+                CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
             Else
                 CMR.SetParameterValue("ml", "")
             End If
@@ -224,16 +224,16 @@ Public Class BonPourAr
 
         If (My.Settings.currency = "دينار") Then
             Dim greordernumber As New NumberToWords
-            CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+            CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "جنيه" Then
             Dim greordernumber As New nbtolaterDj
-            CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+            CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "درهم" Then
             Dim greordernumber As New nbtolaterder
-            CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+            CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "ريـال" Then
             Dim greordernumber As New nbtolaterRial
-            CMR.SetParameterValue("ml", greordernumber.getWords(Lb_sommettc.Text.ToString()))
+            CMR.SetParameterValue("ml", greordernumber.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         Else
             CMR.SetParameterValue("ml", "")
         End If

@@ -156,16 +156,16 @@ Public Class DevisAr
         ' other value leaves "ml" empty.
         If My.Settings.currency = "دينار" Then
             Dim x As New NumberToWords
-            R.SetParameterValue("ml", x.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "جنيه" Then
             Dim x1 As New nbtolaterDj
-            R.SetParameterValue("ml", x1.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x1.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "درهم" Then
             Dim x2 As New nbtolaterder
-            R.SetParameterValue("ml", x2.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x2.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "ريـال" Then
             Dim x3 As New nbtolaterRial
-            R.SetParameterValue("ml", x3.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x3.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         Else
             R.SetParameterValue("ml", "")
         End If
@@ -203,16 +203,16 @@ Public Class DevisAr
         frm1.CrystalReportViewer1.ReportSource = R
         If My.Settings.currency = "دينار" Then
             Dim x As New NumberToWords
-            R.SetParameterValue("ml", x.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "جنيه" Then
             Dim x1 As New nbtolaterDj
-            R.SetParameterValue("ml", x1.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x1.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "درهم" Then
             Dim x2 As New nbtolaterder
-            R.SetParameterValue("ml", x2.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x2.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         ElseIf My.Settings.currency = "ريـال" Then
             Dim x3 As New nbtolaterRial
-            R.SetParameterValue("ml", x3.getWords(Lb_sommettc.Text.ToString))
+            R.SetParameterValue("ml", x3.getWords(FormatNumber(Lb_sommettc.Text, 2, , , TriState.False)))
         Else
             R.SetParameterValue("ml", "")
         End If

@@ -337,8 +337,8 @@ Public Class nbtolaterDj
                 Case Else
             End Select
 
-            ' A zero ones digit adds no connector, so "30" yields just "ثلاثون ".
-            If GetDigit(Right(TensText, 1)) = "" Then    'Retrieve ones place
+            ' A zero ones or tens digit adds no connector, so "30" yields just "ثلاثون " and "05" "خمسة".
+            If GetDigit(Right(TensText, 1)) = "" Or Result = "" Then    'Retrieve ones place
                 Result = GetDigit(Right(TensText, 1)) & Result
             Else
                 Result = GetDigit(Right(TensText, 1)) & An & Result
@@ -687,7 +687,7 @@ Public Class nbtolaterliral
                 Case Else
             End Select
 
-            If GetDigit(Right(TensText, 1)) = "" Then    'Retrieve ones place
+            If GetDigit(Right(TensText, 1)) = "" Or Result = "" Then    'Retrieve ones place
                 Result = GetDigit(Right(TensText, 1)) & Result
             Else
                 Result = GetDigit(Right(TensText, 1)) & An & Result

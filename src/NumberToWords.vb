@@ -272,8 +272,9 @@ Public Class NumberToWords
                 Result = "تسعون "
             End If
 
-            ' With a zero units digit only the tens word is left, so 20 gives "عشرون".
-            If GetDigit(Right(TensText, 1)) = "" Then
+            ' With a zero units digit only the tens word is left, so 20 gives "عشرون"; with a zero
+            ' tens digit, as in cents "05", only the unit.
+            If GetDigit(Right(TensText, 1)) = "" Or Result = "" Then
                 Result = GetDigit(Right(TensText, 1)) & Result
             Else
                 Result = GetDigit(Right(TensText, 1)) & An & Result

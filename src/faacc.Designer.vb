@@ -39,6 +39,7 @@ Partial Class faacc
         Me.BackupEtRéstorationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuiterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ParametresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BackupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FacturesToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.HhToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Lb_Utilisateur = New System.Windows.Forms.ToolStripLabel()
@@ -49,6 +50,12 @@ Partial Class faacc
         Me.MenuStrip1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'BackupToolStripMenuItem
+        '
+        Me.BackupToolStripMenuItem.Name = "BackupToolStripMenuItem"
+        Me.BackupToolStripMenuItem.Size = New System.Drawing.Size(165, 32)
+        Me.BackupToolStripMenuItem.Text = "النسخ الاحتياطي"
         '
         'ModifierToolStripMenuItem
         '
@@ -152,7 +159,7 @@ Partial Class faacc
         '
         'ParametresToolStripMenuItem
         '
-        Me.ParametresToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModifierToolStripMenuItem, Me.FacturesToolStripMenuItem1})
+        Me.ParametresToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ModifierToolStripMenuItem, Me.FacturesToolStripMenuItem1, Me.BackupToolStripMenuItem})
         Me.ParametresToolStripMenuItem.Font = New System.Drawing.Font("Droid Arabic Kufi", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ParametresToolStripMenuItem.Name = "ParametresToolStripMenuItem"
         Me.ParametresToolStripMenuItem.Size = New System.Drawing.Size(73, 32)
@@ -249,6 +256,7 @@ Partial Class faacc
     Friend WithEvents BackupEtRéstorationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuiterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParametresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FacturesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Lb_Utilisateur As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip

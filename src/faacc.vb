@@ -67,7 +67,7 @@ Public Class faacc
         End If
 
         ' To open webpage in internet when the app loading.
-        Process.Start("http://www.vendor.example/")
+        Process.Start("xdg-open", "http://www.vendor.example/")
         'To open web form in internet in the app.
         WebBrowser1.Navigate("http://www.vendor.example/ads1.html")
         WebBrowser1.ScriptErrorsSuppressed = True
@@ -106,7 +106,7 @@ Public Class faacc
         BacuprestAr.Show()
     End Sub
 
-    Private Sub BackupToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BackupToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BackupToolStripMenuItem.Click
         WebBrowser1.Visible = False
         WebBrowser2.Visible = False
         ParamBackup.MdiParent = Me
@@ -123,7 +123,7 @@ Public Class faacc
     End Sub
 
     Private Sub HhToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HhToolStripMenuItem.Click
-        Process.Start("http://www.shop.example")
+        Process.Start("xdg-open", "http://www.shop.example")
     End Sub
 
     Private Sub RechercherToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RechercherToolStripMenuItem.Click
@@ -148,6 +148,9 @@ Public Class faacc
     End Sub
 
     Private Sub بحثToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles بحثToolStripMenuItem.Click
-
+        WebBrowser1.Visible = False
+        WebBrowser2.Visible = False
+        RechercherDevi.MdiParent = Me
+        RechercherDevi.Show()
     End Sub
 End Class

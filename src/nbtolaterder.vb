@@ -201,7 +201,7 @@ Public Class nbtolaterder
                 Case Else
             End Select
             ' Retrieve ones place.
-            If GetDigit(Right(TensText, 1)) = "" Then
+            If GetDigit(Right(TensText, 1)) = "" Or Result = "" Then
                 Result = GetDigit(Right(TensText, 1)) & Result
             Else
                 Result = GetDigit(Right(TensText, 1)) & An & Result

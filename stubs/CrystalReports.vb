@@ -2,18 +2,23 @@
 ' a report document keeps the data and the parameters it is given, and the viewer shows them as
 ' plain text, each parameter and then each table's rows.
 Imports System.Text
+Imports CrystalDecisions.CrystalReports.Engine
 
 Namespace CrystalDecisions.CrystalReports.Engine
     Public Class ReportDocument
         Public ReadOnly Property Parameters As New Dictionary(Of String, Object)
         Public Property DataSource As DataSet
+        ' Raised when the data or a parameter changes, so that a viewer shows them again.
+        Public Event Changed As EventHandler
 
         Public Sub SetDataSource(dataSet As DataSet)
             DataSource = dataSet
+            RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
         Public Sub SetParameterValue(name As String, value As Object)
             Parameters(name) = value
+            RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
         Public Overrides Function ToString() As String
@@ -58,10 +63,16 @@ Namespace CrystalDecisions.Windows.Forms
                 Return _reportSource
             End Get
             Set(value As Object)
+                If TypeOf _reportSource Is ReportDocument Then RemoveHandler CType(_reportSource, ReportDocument).Changed, AddressOf ShowReport
                 _reportSource = value
-                Text = Convert.ToString(value)
+                If TypeOf value Is ReportDocument Then AddHandler CType(value, ReportDocument).Changed, AddressOf ShowReport
+                ShowReport(Me, EventArgs.Empty)
             End Set
         End Property
+
+        Private Sub ShowReport(sender As Object, e As EventArgs)
+            Text = Convert.ToString(_reportSource)
+        End Sub
 
         Public Sub Zoom(percent As Integer)
         End Sub
