@@ -32,6 +32,7 @@ Partial Class FormUser
         Me.PassColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ActiveColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Bt_enregistrer = New System.Windows.Forms.Button()
+        Me.Bt_nouveau = New System.Windows.Forms.Button()
         CType(Me.FacturationDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UserBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UserDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -62,6 +63,7 @@ Partial Class FormUser
         '
         'UserDataGridView
         '
+        Me.UserDataGridView.AllowUserToAddRows = False
         Me.UserDataGridView.AutoGenerateColumns = False
         Me.UserDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.UsernameColumn, Me.PassColumn, Me.ActiveColumn})
         Me.UserDataGridView.DataSource = Me.UserBindingSource
@@ -101,12 +103,22 @@ Partial Class FormUser
         Me.Bt_enregistrer.TabIndex = 1
         Me.Bt_enregistrer.Text = "Enregistrer / تسجيل"
         '
+        'Bt_nouveau
+        '
+        Me.Bt_nouveau.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Bt_nouveau.Location = New System.Drawing.Point(0, 251)
+        Me.Bt_nouveau.Name = "Bt_nouveau"
+        Me.Bt_nouveau.Size = New System.Drawing.Size(484, 30)
+        Me.Bt_nouveau.TabIndex = 2
+        Me.Bt_nouveau.Text = "Nouveau / جديد"
+        '
         'FormUser
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(484, 311)
         Me.Controls.Add(Me.UserDataGridView)
+        Me.Controls.Add(Me.Bt_nouveau)
         Me.Controls.Add(Me.Bt_enregistrer)
         Me.Name = "FormUser"
         Me.Text = "Utilisateurs / المستخدمين"
@@ -126,4 +138,5 @@ Partial Class FormUser
     Friend WithEvents PassColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ActiveColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents Bt_enregistrer As System.Windows.Forms.Button
+    Friend WithEvents Bt_nouveau As System.Windows.Forms.Button
 End Class

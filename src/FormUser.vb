@@ -10,6 +10,10 @@ Public Class FormUser
         Me.UserTableAdapter.Fill(Me.FacturationDataSet.user)
     End Sub
 
+    Private Sub Bt_nouveau_Click(sender As System.Object, e As System.EventArgs) Handles Bt_nouveau.Click
+        Me.UserBindingSource.AddNew()
+    End Sub
+
     Private Sub Bt_enregistrer_Click(sender As System.Object, e As System.EventArgs) Handles Bt_enregistrer.Click
         Me.Validate()
         Me.UserBindingSource.EndEdit()
