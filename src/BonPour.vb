@@ -311,7 +311,7 @@ Public Class BonPour
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        If (DataGridView2.Rows.Count = 0) Then
+        If (DataGridView2.Rows.Count <= 1) Then
             MsgBox("la liste est vide..", MsgBoxStyle.Exclamation, "erreur")
             Exit Sub
         ElseIf (ComboBox1.SelectedIndex = -1) Then

@@ -284,7 +284,7 @@ Public Class Crierundevis
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        If DataGridView2.Rows.Count = 0 Then
+        If DataGridView2.Rows.Count <= 1 Then
             MsgBox("la liste est vide..", MsgBoxStyle.Exclamation, "erreur")
             Return
         End If

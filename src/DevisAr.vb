@@ -106,7 +106,7 @@ Public Class DevisAr
     ''' row the grid keeps for new input.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        If DataGridView2.Rows.Count = 0 Then
+        If DataGridView2.Rows.Count <= 1 Then
             MsgBox("la liste est vide..", MsgBoxStyle.Exclamation, "erreur")
             Exit Sub
         End If

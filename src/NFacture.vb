@@ -242,7 +242,7 @@ Public Class NFacture
 
         ' The checks run in this order: lines, payment mode, client. Focus goes to the first
         ' missing one.
-        If DataGridView2.Rows.Count = 0 Then
+        If DataGridView2.Rows.Count <= 1 Then
             MsgBox("la liste est vide..", MsgBoxStyle.Exclamation, "erreur")
             Exit Sub
         End If

@@ -214,7 +214,7 @@ Public Class nfa
     ''' texts, so the labels must be current when this runs.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Me.DataGridView2.Rows.Count = 0 Then
+        If Me.DataGridView2.Rows.Count <= 1 Then
             MsgBox("قائمة العروض فارغة.....", MsgBoxStyle.Exclamation, "خطأ")
             Return
         End If
@@ -353,11 +353,12 @@ Public Class nfa
 
         End If
 
-        ' When the duty box in column 4 is unticked, the duty rate is cleared.
+        ' When the duty box in column 4 is unticked, or the rate is not a number, the duty rate is
+        ' cleared.
         If e.ColumnIndex = 5 Then
             If DataGridView2.Rows(e.RowIndex).Cells(4).Value = True Then
                 If Not IsNumeric(DataGridView2.Rows(e.RowIndex).Cells(5).Value) Then
-                    DataGridView2.Rows(e.RowIndex).Cells(3).Value = ""
+                    DataGridView2.Rows(e.RowIndex).Cells(5).Value = ""
                 End If
             Else
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = ""

@@ -45,6 +45,23 @@ Public Class Screens
         window.Close()
     End Sub
 
+    ''' <summary>Types value into a cell of a grid (ticks a check box cell), as a user does.</summary>
+    Public Shared Sub Enter(grid As DataGridView, row As Integer, column As Integer, value As Object)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        If grid.EditingControl IsNot Nothing Then
+            grid.EditingControl.Text = CStr(value)
+        Else
+            CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = value
+        End If
+        grid.EndEdit()
+    End Sub
+
+    ''' <summary>Gives a control the focus as a click does (here no window manager activates the form).</summary>
+    Public Shared Sub Focus(control As Control)
+        GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
         For Each child As Control In parent.Controls
             Yield child

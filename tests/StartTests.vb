@@ -17,14 +17,6 @@ Public Class StartTests
         username = Nothing
     End Sub
 
-    ''' <summary>Types a value into the grid's last row, as a user does.</summary>
-    Private Shared Sub Type(grid As DataGridView, column As DataGridViewColumn, value As String)
-        grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(column.Index)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = value
-        grid.EndEdit()
-    End Sub
-
     Private Shared Function LogIn(user As String, pass As String, arabic As Boolean) As Screens
         Dim screen = MyProject.Forms.entre
         screen.Show()
@@ -73,7 +65,7 @@ Public Class StartTests
         Dim clients As New ajouterncl()
         clients.Show()
         clients.BindingNavigatorAddNewItem.PerformClick()
-        Type(clients.ClientDataGridView, clients.DataGridViewTextBoxColumn1, "Sarl Atlas")
+        Screens.Enter(clients.ClientDataGridView, 0, clients.DataGridViewTextBoxColumn1.Index, "Sarl Atlas")
         clients.ClientBindingNavigatorSaveItem.PerformClick()
 
         Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM Client WHERE RS = 'Sarl Atlas'"))
@@ -84,8 +76,9 @@ Public Class StartTests
         Dim users As New FormUser()
         users.Show()
         users.Bt_nouveau.PerformClick()
-        Type(users.UserDataGridView, users.UsernameColumn, "sara")
-        Type(users.UserDataGridView, users.PassColumn, "s3cret")
+        Dim row = users.UserDataGridView.RowCount - 1
+        Screens.Enter(users.UserDataGridView, row, users.UsernameColumn.Index, "sara")
+        Screens.Enter(users.UserDataGridView, row, users.PassColumn.Index, "s3cret")
         users.Bt_enregistrer.PerformClick()
 
         LogIn("sara", "s3cret", arabic:=False)
