@@ -293,6 +293,8 @@ Public Class HistoriqA
         If dt.Factures.Rows.Count = 0 Then Exit Sub
         Dim ClientTableAdapter01 As New FacturationDataSetTableAdapters.ClientTableAdapter
         ClientTableAdapter01.FillBy(dt.Client, dt.Factures.Rows(0).Item(3))
+        Me.facturerap.DataTable2.Clear()
+        Me.facturerap.DataTable5.Clear()
         Me.facturerap.DataTable2.AddDataTable2Row(TextBox1.Text, dt.Factures.Rows(0).Item(1), dt.Factures.Rows(0).Item(2), dt.Factures.Rows(0).Item(3), dt.Factures.Rows(0).Item(4), dt.Factures.Rows(0).Item(5), dt.Factures.Rows(0).Item(8), dt.Factures.Rows(0).Item(7), dt.Factures.Rows(0).Item(8), dt.Client.Rows(0).Item(0), dt.Factures.Rows(0).Item(10), My.Settings.Activite)
         Me.facturerap.DataTable5.AddDataTable5Row(dt.Client.Rows(0).Item(7), dt.Client.Rows(0).Item(0), dt.Client.Rows(0).Item(1), dt.Client.Rows(0).Item(2), dt.Client.Rows(0).Item(6), dt.Client.Rows(0).Item(4), dt.Client.Rows(0).Item(5), dt.Client.Rows(0).Item("nart"))
         Dim DFacturesTableAdapter01 As New FacturationDataSetTableAdapters.DFacturesTableAdapter

@@ -72,6 +72,7 @@ Namespace CrystalDecisions.Windows.Forms
 
         Private Sub ShowReport(sender As Object, e As EventArgs)
             Text = Convert.ToString(_reportSource)
+            [Select](0, 0)
         End Sub
 
         Public Sub Zoom(percent As Integer)

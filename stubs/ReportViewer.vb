@@ -35,6 +35,7 @@ Namespace Microsoft.Reporting.WinForms
                 Next
             Next
             Me.Text = text.ToString()
+            [Select](0, 0)
         End Sub
     End Class
 End Namespace

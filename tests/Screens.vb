@@ -62,6 +62,12 @@ Public Class Screens
         GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Clicks a node of a tree, as a user does.</summary>
+    Public Shared Sub Click(node As TreeNode)
+        node.TreeView.SelectedNode = node
+        GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(node.TreeView, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
+    End Sub
+
     Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
         For Each child As Control In parent.Controls
             Yield child
