@@ -325,6 +325,7 @@ Public Class BonPourAr
     ''' </summary>
     Private Sub Bt_openFacture_Click(sender As Object, e As EventArgs) Handles Bt_openFacture.Click
         Dim da As New DataSetDEvis
+        DataGridView2.Rows.Clear()
         Dim ADP As New DataSetDEvisTableAdapters.HDevisTableAdapter
         Dim dtp As New DataSetDEvisTableAdapters.DDevisTableAdapter
         da.HDevis.Clear()

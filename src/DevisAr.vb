@@ -291,6 +291,7 @@ Public Class DevisAr
     ''' </summary>
     Private Sub Bt_openFacture_Click(sender As System.Object, e As System.EventArgs) Handles Bt_openFacture.Click
         Dim dataset As New DataSetDEvis
+        DataGridView2.Rows.Clear()
         Dim DAHD As New Facturation.DataSetDEvisTableAdapters.HDevisTableAdapter
         Dim DADD As New Facturation.DataSetDEvisTableAdapters.DDevisTableAdapter
 
