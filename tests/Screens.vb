@@ -68,6 +68,15 @@ Public Class Screens
         GetType(TreeView).GetMethod("OnNodeMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(node.TreeView, {New TreeNodeMouseClickEventArgs(node, MouseButtons.Left, 1, 0, 0)})
     End Sub
 
+    ''' <summary>Lets the program run until done holds (a picture loading, say), for 5 s at most.</summary>
+    Public Shared Sub Wait(done As Func(Of Boolean))
+        Dim limit = Now.AddSeconds(5)
+        While Not done() AndAlso Now < limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
     Private Shared Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
         For Each child As Control In parent.Controls
             Yield child
