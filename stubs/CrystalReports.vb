@@ -45,14 +45,8 @@ Namespace CrystalDecisions.Windows.Forms
     End Enum
 
     Public Class CrystalReportViewer
-        Inherits TextBox
+        Inherits PlainTextView
         Private _reportSource As Object
-
-        Public Sub New()
-            Multiline = True
-            [ReadOnly] = True
-            ScrollBars = ScrollBars.Both
-        End Sub
 
         Public Property ActiveViewIndex As Integer
         Public Property ShowGroupTreeButton As Boolean
@@ -71,8 +65,7 @@ Namespace CrystalDecisions.Windows.Forms
         End Property
 
         Private Sub ShowReport(sender As Object, e As EventArgs)
-            Text = Convert.ToString(_reportSource)
-            [Select](0, 0)
+            ShowText(Convert.ToString(_reportSource))
         End Sub
 
         Public Sub Zoom(percent As Integer)

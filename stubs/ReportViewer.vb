@@ -15,13 +15,7 @@ Namespace Microsoft.Reporting.WinForms
     End Class
 
     Public Class ReportViewer
-        Inherits TextBox
-
-        Public Sub New()
-            Multiline = True
-            [ReadOnly] = True
-            ScrollBars = ScrollBars.Both
-        End Sub
+        Inherits PlainTextView
 
         Public ReadOnly Property LocalReport As New LocalReport
 
@@ -34,8 +28,7 @@ Namespace Microsoft.Reporting.WinForms
                     text.AppendLine(String.Join(" | ", row))
                 Next
             Next
-            Me.Text = text.ToString()
-            [Select](0, 0)
+            ShowText(text.ToString())
         End Sub
     End Class
 End Namespace
