@@ -292,7 +292,7 @@ Public Class NFacture
             ' leaves out. Arguments follow the DFactures positions that Bt_openFacture reads back:
             ' 1 désignation, 2 Qte, 3 PU, 4 Montant, 5 Unité, 6 tva box, 7 tax box, 8 tva rate, 9
             ' tax rate.
-            tb1.Insert(Tx_nf.Text, DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(6).Value, DataGridView2.Rows(i).Cells(8).Value, DataGridView2.Rows(i).Cells(9).Value, DataGridView2.Rows(i).Cells(7).Value, DataGridView2.Rows(i).Cells(2).Value, DataGridView2.Rows(i).Cells(4).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value)
+            tb1.Insert(Tx_nf.Text, DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(6).Value, DataGridView2.Rows(i).Cells(8).Value, DataGridView2.Rows(i).Cells(9).Value, Convert.ToString(DataGridView2.Rows(i).Cells(7).Value), CBool(DataGridView2.Rows(i).Cells(2).Value), CBool(DataGridView2.Rows(i).Cells(4).Value), DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value)
         Next
 
         MsgBox("L’opération est effectuée avec succès", MsgBoxStyle.Information, "Confirmation")

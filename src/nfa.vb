@@ -250,7 +250,7 @@ Public Class nfa
 
         ' RowCount - 2 leaves out the trailing new-entry row of the grid.
         For i As Integer = 0 To (DataGridView2.RowCount - 2)
-            DTdf.Insert(Tx_nf.Text, DataGridView2.Rows(i).Cells(1).Value, CSng(DataGridView2.Rows(i).Cells(6).Value), CSng(DataGridView2.Rows(i).Cells(8).Value), CSng(DataGridView2.Rows(i).Cells(9).Value), DataGridView2.Rows(i).Cells(7).Value, DataGridView2.Rows(i).Cells(2).Value, DataGridView2.Rows(i).Cells(4).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value)
+            DTdf.Insert(Tx_nf.Text, DataGridView2.Rows(i).Cells(1).Value, CSng(DataGridView2.Rows(i).Cells(6).Value), CSng(DataGridView2.Rows(i).Cells(8).Value), CSng(DataGridView2.Rows(i).Cells(9).Value), Convert.ToString(DataGridView2.Rows(i).Cells(7).Value), CBool(DataGridView2.Rows(i).Cells(2).Value), CBool(DataGridView2.Rows(i).Cells(4).Value), DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value)
         Next
         MsgBox("العملية تمت بنجاح", MsgBoxStyle.Information, "تأكيد")
     End Sub

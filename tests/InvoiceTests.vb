@@ -113,6 +113,27 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub AReopenedInvoiceKeepsTheQuantityAndPriceOfALineWithAnUntickedVatBox()
+        Dim screen As New NFacture()
+        screen.Show()
+        screen.ComboBox1.SelectedValue = 1
+        screen.ComboBox2.SelectedItem = "Espèce"
+        Screens.Enter(screen.DataGridView2, 0, 1, "Encre noire")
+        Screens.Enter(screen.DataGridView2, 0, 6, 3)
+        Screens.Enter(screen.DataGridView2, 0, 8, 150)
+        Screens.Focus(screen.DataGridView2)
+        Screens.Run(AddressOf screen.Button1.PerformClick)
+
+        Dim reopened As New NFacture()
+        reopened.Show()
+        reopened.Tx_nf.Text = "001/" & Year
+        reopened.Bt_openFacture.PerformClick()
+
+        Assert.Equal(3.0, CDbl(reopened.DataGridView2.Rows(0).Cells(6).Value))
+        Assert.Equal(150.0, CDbl(reopened.DataGridView2.Rows(0).Cells(8).Value))
+    End Sub
+
+    <Fact>
     Public Sub ThePrintedInvoiceHoldsTheCompanyInvoiceClientLinesTotalsAndWords()
         MySettings.Default.rs = "Imprimerie du Port"
         StoreInvoice("004/" & Year)
