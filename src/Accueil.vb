@@ -31,9 +31,13 @@ Public Class Accueil
         End If
        
         ' Closing always overwrites the backup with the current database, and the next start
-        ' restores from this copy. Errors here are not caught.
-        My.Computer.FileSystem.CopyFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Facturation.sdf"), IO.Path.Combine(BackupPath, "Facturation.sdf"), True)
-        ' This runs only after the copy has succeeded.
+        ' restores from this copy. A failed copy is ignored so the close can go on.
+        Try
+            My.Computer.FileSystem.CopyFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "Facturation.sdf"), IO.Path.Combine(BackupPath, "Facturation.sdf"), True)
+        Catch ex As Exception
+
+        End Try
+        ' This runs whether or not the copy has succeeded.
         entre.Close()
     End Sub
 
