@@ -372,8 +372,12 @@ Public Class BonPourAr
     ''' Reloads clients so that those added in clientar while this form is open can be picked.
     ''' </summary>
     Private Sub ComboBox1_MouseHover(sender As Object, e As EventArgs) Handles ComboBox1.MouseHover
+        Dim sel As Object = ComboBox1.SelectedValue
         Me.DataSetDEvis.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.DataSetDEvis.Client)
+        If sel IsNot Nothing Then
+            ComboBox1.SelectedValue = sel
+        End If
     End Sub
 
     ''' <summary>
@@ -422,10 +426,11 @@ Public Class BonPourAr
 
 
             Catch ex As Exception
-                ' Non-numeric input lands here. Price and quantity are zeroed, but M and the
-                ' totals keep their previous values until the next edit.
+                ' Non-numeric input lands here. Price, quantity and M are zeroed and the
+                ' totals recomputed.
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If
@@ -469,6 +474,7 @@ Public Class BonPourAr
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If
@@ -509,6 +515,7 @@ Public Class BonPourAr
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If
