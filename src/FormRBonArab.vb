@@ -78,12 +78,18 @@ Public Class FormRBonArab
                 Dim rport As CrystalDecisions.CrystalReports.Engine.ReportDocument
                 rport = New arab_A5CrystalBonPour
                 rport.SetDataSource(ds2)
+                Dim oldRport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
                 CrystalReportViewer1.ReportSource = rport
+                If oldRport IsNot Nothing Then
+                    oldRport.Close()
+                    oldRport.Dispose()
+                End If
                 rport.SetParameterValue("telc", "")
                 rport.SetParameterValue("mtel", My.Settings.Tel)
                 rport.SetParameterValue("mad", My.Settings.Addresse)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub Bt_Rech_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Rech.Click

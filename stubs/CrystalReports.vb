@@ -21,6 +21,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
+        ' The stand-in holds no engine or temporary file, so closing and disposing release nothing.
+        Public Sub Close()
+        End Sub
+
+        Public Sub Dispose()
+        End Sub
+
         Public Overrides Function ToString() As String
             Dim text As New StringBuilder(Me.GetType().Name & Environment.NewLine)
             For Each parameter In Parameters
