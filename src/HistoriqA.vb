@@ -68,7 +68,7 @@ Public Class HistoriqA
         For i = 0 To tv.Factures.Rows.Count - 1
             Dim ClientTableAdapter As New FacturationDataSetTableAdapters.ClientTableAdapter
             ClientTableAdapter.FillBy(tv.Client, tv.Factures.Rows(i).Item(3))
-            key = tv.Factures.Rows(i).Item(0) & " -- " & tv.Factures.Rows(i).Item(1) & " -- " & FormatNumber(tv.Factures.Rows(i).Item(2)).ToString & " -- " & tv.Client.Rows(0).Item(0).ToString
+            key = tv.Factures.Rows(i).Item(0) & " -- " & tv.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(tv.Factures.Rows(i).Item(2)) + Double.Parse(tv.Factures.Rows(i).Item(4)) + Double.Parse(tv.Factures.Rows(i).Item(5))).ToString & " -- " & tv.Client.Rows(0).Item(0).ToString
 
             Me.TreeView1.Nodes.Add(key, key)
         Next
@@ -107,6 +107,7 @@ Public Class HistoriqA
         Me.facturerap.logo.Clear()
         Me.LogoTableAdapter.Fill(Me.facturerap.logo)
 
+        Me.facturerap.DataTable4.Clear()
         ' The logo row is copied only when one exists; DataSet4 of the report reads DataTable4.
         If Me.facturerap.logo.Rows.Count <> 0 Then
             Me.facturerap.DataTable4.AddDataTable4Row(Me.facturerap.logo.Rows(0).Item(0))
@@ -241,7 +242,7 @@ Public Class HistoriqA
 
             Dim ClientTableAdapter As New FacturationDataSetTableAdapters.ClientTableAdapter
             ClientTableAdapter.FillBy(tv.Client, tv.Factures.Rows(i).Item(3))
-            key = tv.Factures.Rows(i).Item(0) & " -- " & tv.Factures.Rows(i).Item(1) & " -- " & FormatNumber(tv.Factures.Rows(i).Item(2)).ToString & " -- " & tv.Client.Rows(0).Item(0).ToString
+            key = tv.Factures.Rows(i).Item(0) & " -- " & tv.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(tv.Factures.Rows(i).Item(2)) + Double.Parse(tv.Factures.Rows(i).Item(4)) + Double.Parse(tv.Factures.Rows(i).Item(5))).ToString & " -- " & tv.Client.Rows(0).Item(0).ToString
             Me.TreeView1.Nodes.Add(key, key)
         Next
     End Sub
@@ -279,6 +280,7 @@ Public Class HistoriqA
         Me.facturerap.logo.Clear()
         Me.LogoTableAdapter.Fill(Me.facturerap.logo)
 
+        Me.facturerap.DataTable4.Clear()
         If Me.facturerap.logo.Rows.Count <> 0 Then
             Me.facturerap.DataTable4.AddDataTable4Row(Me.facturerap.logo.Rows(0).Item(0))
 
