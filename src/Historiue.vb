@@ -9,7 +9,6 @@ Imports Microsoft.Reporting.WinForms
 Public Class Historiue
 
     Private toLeter As New NBToLetter()
-    Private indtv As Integer = 0
 
     ''' <summary>
     ''' Builds the invoice number suggestions for TextBox1 from column 0 of every invoice row.
@@ -82,9 +81,8 @@ Public Class Historiue
     Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
 
 
-        ' The delete handler removes the tree node at this index. This event also fires on
-        ' right-click, so the node under the context menu is recorded before the menu opens.
-        indtv = e.Node.Index
+        ' The delete handler removes the selected node. This event also fires on right-click, so
+        ' the node under the context menu is selected before the menu opens.
         TreeView1.SelectedNode = e.Node
         Dim actv, Addr, mail, nartn, rsn, niSn, RIBn As String
 
@@ -129,6 +127,7 @@ Public Class Historiue
 
         ' A logo row is added only when the logo table has one. With no logo, this step adds
         ' nothing to the report's logo dataset.
+        Me.facturerap.DataTable4.Clear()
         If Me.facturerap.logo.Rows.Count <> 0 Then
             Me.facturerap.DataTable4.AddDataTable4Row(Me.facturerap.logo.Rows(0).Item(0))
         End If
@@ -291,6 +290,7 @@ Public Class Historiue
         facturerapp.DFactures.Clear()
         daFF.Fill(facturerapp.DFactures)
         Me.facturerap.logo.Clear()
+        Me.facturerap.DataTable4.Clear()
         LogoTableAdapter.Fill(Me.facturerap.logo)
 
         If Me.facturerap.logo.Rows.Count <> 0 Then
@@ -368,9 +368,9 @@ Public Class Historiue
         r = Nothing
         ' A node must be selected, or y is Nothing and y.Text throws.
         y = TreeView1.SelectedNode
-        ' Takes the text before the first single hyphen and trims it. This gives the same number
-        ' as the click handler only when the number itself contains no hyphen.
-        r = Trim(Split(y.Text, "-")(0))
+        ' Takes the text before the first " -- " and trims it, the same number the click handler
+        ' reads.
+        r = Trim(Split(y.Text, " -- ")(0))
         sd = MsgBox("voulez vous supprimé la facture N° : " & r, vbQuestion Or vbOKCancel, "suppression")
         ' MsgBox returns OK as 1 and Cancel as 2. The result is held as a string and compared with
         ' 1.
@@ -383,9 +383,8 @@ Public Class Historiue
             dfa.DeleteQuery(r)
             MsgBox("la facture N°  " & r & " est supprimé avec succés", vbInformation, "confirmation")
             ReportViewer1.Clear()
-            ' Removes the node recorded at the last node click instead of reloading the list, so
-            ' this relies on that click having targeted the node being deleted.
-            TreeView1.Nodes.RemoveAt(indtv)
+            ' Removes the selected node instead of reloading the list.
+            TreeView1.Nodes.Remove(y)
         End If
 
     End Sub
