@@ -29,6 +29,12 @@ Public Class Parametre
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Dim tva As Single
+        Dim tax As Single
+        If Not Single.TryParse(Tx_tva.Text, tva) OrElse Not Single.TryParse(Tx_tax.Text, tax) Then
+            MsgBox("Valeur numérique invalide", MsgBoxStyle.Critical, "erreur")
+            Exit Sub
+        End If
         My.Settings.Addresse = Tx_adres.Text
         My.Settings.AI = Tx_aimpo.Text
         My.Settings.MF = Tx_mf.Text
@@ -38,12 +44,12 @@ Public Class Parametre
         My.Settings.rs = Tx_rs.Text
         My.Settings.Tel = Tx_tel.Text
         My.Settings.Lacation = Tx_location.Text
-        ' CSng follows the current culture and throws on non-numeric text, before Save runs.
-        My.Settings.tva = CSng(Tx_tva.Text)
+        ' The numeric fields were parsed above with the current culture, before any setting changes.
+        My.Settings.tva = tva
         My.Settings.Activite = Tx_Activité.Text
         My.Settings.currency = Cb_devise.Text
         My.Settings.curencyc = ComboBox1.Text
-        My.Settings.tax = CSng(Tx_tax.Text)
+        My.Settings.tax = tax
 
         My.Settings.Save()
         MsgBox("enregistrement avec succées", MsgBoxStyle.Information, "confirmation")
