@@ -114,8 +114,8 @@ Public Class RechercherDevi
 
     ''' <summary>
     ''' Runs on every keystroke. The report is only built once a header row matches the typed
-    ''' number. Any exception, such as a quote with no client row, is swallowed and leaves the
-    ''' previous report on screen.
+    ''' number. Any exception, such as a quote with no client row, clears the viewer and is
+    ''' shown in a message.
     ''' </summary>
     Private Sub TextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles TextBox1.TextChanged
         Try
@@ -153,6 +153,8 @@ Public Class RechercherDevi
                 CrystalReportViewer1.Zoom(75)
             End If
         Catch ex As Exception
+            CrystalReportViewer1.ReportSource = Nothing
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
