@@ -40,7 +40,7 @@ Public Class nbtolaterRial
         Dinar(4, 2) = " بليونين "
         Dinar(4, 3) = " بلايين "
         Dinar(5, 1) = " تريليون "
-        Dinar(5, 2) = " تريليون "
+        Dinar(5, 2) = " تريليونين "
         Dinar(5, 3) = " تريليون "
 
         MyNumber = Convert.ToString(MyNumber)
