@@ -114,6 +114,11 @@ Public Class nfa
         Return liste3
     End Function
 
+    Private Function unitF(ByVal v As Object) As Double
+        If IsNumeric(v) Then Return CDbl(v)
+        Return 1
+    End Function
+
     ''' <summary>
     ''' Autocomplete is attached only when both the column index and its header text match. Moving
     ''' or renaming a column drops its suggestions without any error.
@@ -205,8 +210,10 @@ Public Class nfa
     ''' reopening the form.
     ''' </summary>
     Private Sub ComboBox1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.MouseHover
+        Dim sel As Object = ComboBox1.SelectedValue
         Me.FacturationDataSet.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.FacturationDataSet.Client)
+        If sel IsNot Nothing Then ComboBox1.SelectedValue = sel
     End Sub
 
     ''' <summary>
@@ -226,6 +233,14 @@ Public Class nfa
         If Me.ComboBox1.SelectedIndex = -1 Then
             MsgBox("إختر عميل ", MsgBoxStyle.Exclamation, "خطأ")
             Me.ComboBox1.Focus()
+            Return
+        End If
+
+        Dim DSc As New FacturationDataSet
+        Dim fcc As New FacturationDataSetTableAdapters.FacturesTableAdapter
+        fcc.FillBy(DSc.Factures, Trim(Me.Tx_nf.Text).ToString)
+        If DSc.Factures.Rows.Count > 0 Then
+            MsgBox("الفاتورة موجودة", MsgBoxStyle.Exclamation, "خطأ")
             Return
         End If
 
@@ -275,9 +290,8 @@ Public Class nfa
 
         For i As Integer = 0 To (DS.DFactures.Rows.Count - 1)
             ' Stored fields map back to grid columns 1 to 8 from items 1, 6, 8, 7, 9, 2, 5 and 3.
-            ' M is rebuilt as item 3 × item 2. It takes no multiplier from the unit, and item 4 is
-            ' not read.
-            Me.DataGridView2.Rows.Add(i + 1, DS.DFactures.Rows(i).Item(1), DS.DFactures.Rows(i).Item(6), DS.DFactures.Rows(i).Item(8), DS.DFactures.Rows(i).Item(7), DS.DFactures.Rows(i).Item(9), DS.DFactures.Rows(i).Item(2), DS.DFactures.Rows(i).Item(5), DS.DFactures.Rows(i).Item(3), (Double.Parse(DS.DFactures.Rows(i).Item(3)) * Double.Parse(DS.DFactures.Rows(i).Item(2))))
+            ' M is taken from item 4, the stored total, so any unit multiplier is kept.
+            Me.DataGridView2.Rows.Add(i + 1, DS.DFactures.Rows(i).Item(1), DS.DFactures.Rows(i).Item(6), DS.DFactures.Rows(i).Item(8), DS.DFactures.Rows(i).Item(7), DS.DFactures.Rows(i).Item(9), DS.DFactures.Rows(i).Item(2), DS.DFactures.Rows(i).Item(5), DS.DFactures.Rows(i).Item(3), DS.DFactures.Rows(i).Item(4))
         Next
         ' Order matters here. The checkbox is set first, and the later assignment to
         ' ComboBox2.SelectedItem raises SelectedIndexChanged. That handler hides and unchecks
@@ -305,9 +319,10 @@ Public Class nfa
         DTP_dateCheque.Value = CDate(DS.Factures.Rows(0).Item(9))
         ComboBox1.SelectedValue = DS.Factures.Rows(0).Item(3)
         Lb_sommeht.Text = FormatNumber(DS.Factures.Rows(0).Item(2))
-        ' TTC here is items 2 + 5 + 4. Item 11, which the save writes from Lb_mtax, is not added,
-        ' and Lb_mtax is not refreshed.
-        Lb_sommettc.Text = FormatNumber((DS.Factures.Rows(0).Item(2) + DS.Factures.Rows(0).Item(5) + DS.Factures.Rows(0).Item(4)))
+        ' TTC here is items 2 + 5 + 4 + 11. Item 11, which the save writes from Lb_mtax, is
+        ' shown again in Lb_mtax.
+        Lb_sommettc.Text = FormatNumber((DS.Factures.Rows(0).Item(2) + DS.Factures.Rows(0).Item(5) + DS.Factures.Rows(0).Item(4) + DS.Factures.Rows(0).Item(11)))
+        Lb_mtax.Text = FormatNumber(DS.Factures.Rows(0).Item(11))
         Lb_sommetimbre.Text = FormatNumber(DS.Factures.Rows(0).Item(5))
         Lb_sommetva.Text = FormatNumber(DS.Factures.Rows(0).Item(4))
         Me.Tx_bcomd.Enabled = True
@@ -335,14 +350,15 @@ Public Class nfa
 
     End Sub
     Private Sub DataGridView2_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit
-        ' A column-3 value below 100 is taken as a percentage, so 19 becomes 0.19; 100 and above
-        ' is kept as typed. When the VAT box in column 2 is unticked, the rate is cleared. Ending
+        ' A column-3 value from 1 to below 100 is taken as a percentage, so 19 becomes 0.19; a
+        ' value below 1 is kept as already converted, and 100 and above is kept as typed. When the
+        ' VAT box in column 2 is unticked, the rate is cleared. Ending
         ' an edit in column 3 or 5 does not refresh the totals; they update on the next edit in
         ' columns 2, 4, 6, 7 or 8, or on entering column 9.
         If e.ColumnIndex = 3 Then
             If DataGridView2.Rows(e.RowIndex).Cells(2).Value = True Then
                 If IsNumeric(DataGridView2.Rows(e.RowIndex).Cells(3).Value) Then
-                    If DataGridView2.Rows(e.RowIndex).Cells(3).Value < 100 Then
+                    If DataGridView2.Rows(e.RowIndex).Cells(3).Value >= 1 And DataGridView2.Rows(e.RowIndex).Cells(3).Value < 100 Then
                         DataGridView2.Rows(e.RowIndex).Cells(3).Value = DataGridView2.Rows(e.RowIndex).Cells(3).Value / 100
                     End If
                 End If
@@ -402,9 +418,9 @@ Public Class nfa
                 ' Totals are rebuilt from every row, including the empty new-entry row, whose
                 ' blank cells add nothing. VAT for a row is M times the rate in column 3, or
                 ' My.Settings.tva when that cell is not numeric. Duty for a row is quantity (6)
-                ' times the rate in column 5, or My.Settings.tax, times column 7. For example, M
-                ' 1000 at 0.19 adds 190, and quantity 10 at rate 5 with 2 in column 7 adds 100 of
-                ' duty.
+                ' times the rate in column 5, or My.Settings.tax, times column 7 when numeric, else
+                ' 1. For example, M 1000 at 0.19 adds 190, and quantity 10 at rate 5 with 2 in column
+                ' 7 adds 100 of duty.
                 som = 0
                 somtva = 0
                 For i As Integer = 0 To DataGridView2.Rows.Count() - 1
@@ -414,9 +430,9 @@ Public Class nfa
                         somtva = somtva + (DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value)
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value And Not IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     ElseIf DataGridView2.Rows(i).Cells(4).Value And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     End If
                     som = som + DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -494,9 +510,9 @@ Public Class nfa
                         somtva = somtva + (DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value)
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value And Not IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     ElseIf DataGridView2.Rows(i).Cells(4).Value And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     End If
                     som = som + DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -560,9 +576,9 @@ Public Class nfa
                         somtva = somtva + (DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value)
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value And Not IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     ElseIf DataGridView2.Rows(i).Cells(4).Value And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     End If
                     som = som + DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -625,9 +641,9 @@ Public Class nfa
                         somtva = somtva + (DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value)
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value And Not IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     ElseIf DataGridView2.Rows(i).Cells(4).Value And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     End If
                     som = som + DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -689,9 +705,9 @@ Public Class nfa
                         somtva = somtva + (DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value)
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value And Not IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value * DataGridView2.Rows(i).Cells(6).Value)
+                        somtax = somtax + (My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value) * DataGridView2.Rows(i).Cells(6).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value * DataGridView2.Rows(i).Cells(6).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value) * DataGridView2.Rows(i).Cells(6).Value)
                     End If
                     som = som + DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -776,9 +792,9 @@ Public Class nfa
                         somtva = somtva + (DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value)
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value And Not IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     ElseIf DataGridView2.Rows(i).Cells(4).Value And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value)
+                        somtax = somtax + (DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value))
                     End If
                     som = som + DataGridView2.Rows(i).Cells(9).Value
                 Next
