@@ -344,7 +344,7 @@ Public Class HistoriqA
         For i = 0 To tv.Factures.Rows.Count - 1
             Dim ClientTableAdapter As New FacturationDataSetTableAdapters.ClientTableAdapter
             ClientTableAdapter.FillBy(tv.Client, tv.Factures.Rows(i).Item(3))
-            key = tv.Factures.Rows(i).Item(0) & " -- " & tv.Factures.Rows(i).Item(1) & " -- " & FormatNumber(tv.Factures.Rows(i).Item(2)).ToString & " -- " & tv.Client.Rows(0).Item(0).ToString
+            key = tv.Factures.Rows(i).Item(0) & " -- " & tv.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(tv.Factures.Rows(i).Item(2)) + Double.Parse(tv.Factures.Rows(i).Item(4)) + Double.Parse(tv.Factures.Rows(i).Item(5))).ToString & " -- " & tv.Client.Rows(0).Item(0).ToString
 
             Me.TreeView1.Nodes.Add(key, key)
         Next
@@ -355,9 +355,9 @@ Public Class HistoriqA
         ' Uses the index saved by the last node click, not the current selection.
         myNode = Me.TreeView1.Nodes(indtv)
 
-        ' The number is the text before the first "-", with spaces trimmed. This matches the " --
-        ' " split only while invoice numbers contain no hyphen.
-        numfc = Trim(Split(myNode.Text, "-")(0))
+        ' The number is the text before the first " -- ", with spaces trimmed, as the click
+        ' handler reads it.
+        numfc = Trim(Split(myNode.Text, " -- ")(0))
         Dim m As String
         m = MsgBox("تريد حدف الفاتورة رقم " & numfc, MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, "حدف")
         ' MsgBox returns MsgBoxResult.Ok, which is 1, for OK. Cancel leaves the database and the

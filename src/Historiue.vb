@@ -41,9 +41,9 @@ Public Class Historiue
             ' Rows(0) below is read as this invoice's client, so the fill must replace the
             ' previous client and must return a row for the id in column 3.
             dac.FillBy(DTF.Client, DTF.Factures.Rows(i).Item(3))
-            ' Here the amount shown is columns 2 + 4 + 5 (HT, TVA, TIMBRE), for example 1000 + 190
-            ' + 10 gives 1200. The other list builders show column 2 alone. Double.Parse throws if
-            ' any of the three is empty or not numeric.
+            ' Here, as in the other list builders, the amount shown is columns 2 + 4 + 5 (HT, TVA,
+            ' TIMBRE), for example 1000 + 190 + 10 gives 1200. Double.Parse throws if any of the
+            ' three is empty or not numeric.
             nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(DTF.Factures.Rows(i).Item(2)) + Double.Parse(DTF.Factures.Rows(i).Item(4)) + Double.Parse(DTF.Factures.Rows(i).Item(5))).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
 
             ' The node key and text are the same string. Later steps recover the invoice number
@@ -72,7 +72,7 @@ Public Class Historiue
         For i = 0 To DTF.Factures.Rows.Count - 1
             Dim dac As New FacturationDataSetTableAdapters.ClientTableAdapter
             dac.FillBy(DTF.Client, DTF.Factures.Rows(i).Item(3))
-            nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(DTF.Factures.Rows(i).Item(2)).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
+            nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(DTF.Factures.Rows(i).Item(2)) + Double.Parse(DTF.Factures.Rows(i).Item(4)) + Double.Parse(DTF.Factures.Rows(i).Item(5))).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
 
             TreeView1.Nodes.Add(nomclntn, nomclntn)
         Next
@@ -241,7 +241,7 @@ Public Class Historiue
         For i = 0 To DTF.Factures.Rows.Count - 1
             Dim dac As New FacturationDataSetTableAdapters.ClientTableAdapter
             dac.FillBy(DTF.Client, DTF.Factures.Rows(i).Item(3))
-            nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(DTF.Factures.Rows(i).Item(2)).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
+            nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(DTF.Factures.Rows(i).Item(2)) + Double.Parse(DTF.Factures.Rows(i).Item(4)) + Double.Parse(DTF.Factures.Rows(i).Item(5))).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
             TreeView1.Nodes.Add(nomclntn, nomclntn)
         Next
 
@@ -354,7 +354,7 @@ Public Class Historiue
             For i = 0 To DTF.Factures.Rows.Count - 1
                 Dim dac As New FacturationDataSetTableAdapters.ClientTableAdapter
                 dac.FillBy(DTF.Client, DTF.Factures.Rows(i).Item(3))
-                nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(DTF.Factures.Rows(i).Item(2)).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
+                nomclntn = (DTF.Factures.Rows(i).Item(0) & " -- " & DTF.Factures.Rows(i).Item(1) & " -- " & FormatNumber(Double.Parse(DTF.Factures.Rows(i).Item(2)) + Double.Parse(DTF.Factures.Rows(i).Item(4)) + Double.Parse(DTF.Factures.Rows(i).Item(5))).ToString & " -- " & DTF.Client.Rows(0).Item(0)).ToString
 
                 TreeView1.Nodes.Add(nomclntn, nomclntn)
             Next
