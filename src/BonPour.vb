@@ -116,8 +116,10 @@ Public Class BonPour
     ''' appears without reopening the form.
     ''' </summary>
     Private Sub ComboBox1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.MouseHover
+        Dim sel As Object = ComboBox1.SelectedValue
         Me.DataSetDEvis.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.DataSetDEvis.Client)
+        If sel IsNot Nothing Then ComboBox1.SelectedValue = sel
     End Sub
 
     Private Sub DataGridView2_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit

@@ -88,8 +88,10 @@ Public Class Crierundevis
 
     Private Sub ComboBox1_MouseHover(sender As Object, e As EventArgs) Handles ComboBox1.MouseHover
         ' Refilling on hover brings in client rows added since the form loaded.
+        Dim sel As Object = ComboBox1.SelectedValue
         Me.FacturationDataSet.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.FacturationDataSet.Client)
+        If sel IsNot Nothing Then ComboBox1.SelectedValue = sel
     End Sub
 
     Private Sub DataGridView2_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit

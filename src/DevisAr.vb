@@ -342,8 +342,10 @@ Public Class DevisAr
     ''' Reloads clients so that ones added through Bt_nc appear without reopening the form.
     ''' </summary>
     Private Sub ComboBox1_MouseHover(sender As System.Object, e As System.EventArgs) Handles ComboBox1.MouseHover
+        Dim sel As Object = ComboBox1.SelectedValue
         Me.DataSetDEvis.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.DataSetDEvis.Client)
+        If sel IsNot Nothing Then ComboBox1.SelectedValue = sel
     End Sub
 
     ''' <summary>

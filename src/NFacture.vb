@@ -234,8 +234,10 @@ Public Class NFacture
     ''' Refilling on hover makes the list include clients added after the form loaded.
     ''' </summary>
     Private Sub ComboBox1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.MouseHover
+        Dim sel As Object = ComboBox1.SelectedValue
         Me.FacturationDataSet.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.FacturationDataSet.Client)
+        If sel IsNot Nothing Then ComboBox1.SelectedValue = sel
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
