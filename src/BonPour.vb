@@ -171,6 +171,7 @@ Public Class BonPour
                 ' A non-numeric price or quantity lands here, and both cells are reset to 0.
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
         End If
 
@@ -211,6 +212,7 @@ Public Class BonPour
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
         End If
 
@@ -251,6 +253,7 @@ Public Class BonPour
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
         End If
 

@@ -135,6 +135,7 @@ Public Class Crierundevis
                 Lb_sommettc.Text = FormatNumber(Mtc + Mtva)
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0 : DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If
@@ -167,6 +168,7 @@ Public Class Crierundevis
                 Lb_sommettc.Text = FormatNumber(Mtc + Mtva)
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0 : DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
         End If
         If e.ColumnIndex = 3 Then
@@ -198,6 +200,7 @@ Public Class Crierundevis
                 Lb_sommettc.Text = FormatNumber(Mtc + Mtva)
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0 : DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
         End If
         If e.ColumnIndex = 1 Then

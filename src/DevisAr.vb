@@ -392,6 +392,7 @@ Public Class DevisAr
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If
@@ -431,6 +432,7 @@ Public Class DevisAr
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If
@@ -470,6 +472,7 @@ Public Class DevisAr
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(5).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(3).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(6, e.RowIndex))
             End Try
 
         End If

@@ -564,10 +564,11 @@ Public Class NFacture
                 Lb_mtax.Text = FormatNumber((somtax))
 
             Catch ex As Exception
-                ' When a conversion raises, PU and Qte of the edited row are reset to 0. The
-                ' labels keep their previous values, because they are only written after the loop.
+                ' When a conversion raises, PU and Qte of the edited row are reset to 0, and the
+                ' column-9 recompute sets its Montant to 0 and rewrites the labels.
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
 
         End If
@@ -660,6 +661,7 @@ Public Class NFacture
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
         End If
 
@@ -750,6 +752,7 @@ Public Class NFacture
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
 
         End If
@@ -840,6 +843,7 @@ Public Class NFacture
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
         End If
         If e.ColumnIndex = 4 Then
@@ -928,6 +932,7 @@ Public Class NFacture
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
 
 

@@ -470,9 +470,10 @@ Public Class nfa
             Catch ex As Exception
                 ' Any conversion failure ends up here, whether it comes from the edited row or
                 ' from any row in the loop. The price and quantity of the edited row are set to 0,
-                ' and the total labels keep their last values.
+                ' and the column-9 recompute sets its M to 0 and rewrites the total labels.
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
         End If
 
@@ -540,6 +541,7 @@ Public Class nfa
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
         End If
 
@@ -604,6 +606,7 @@ Public Class nfa
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
         End If
 
@@ -669,6 +672,7 @@ Public Class nfa
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
         End If
 
@@ -738,6 +742,7 @@ Public Class nfa
             Catch ex As Exception
                 DataGridView2.Rows(e.RowIndex).Cells(8).Value = 0
                 DataGridView2.Rows(e.RowIndex).Cells(6).Value = 0
+                DataGridView2_CellEnter(sender, New DataGridViewCellEventArgs(9, e.RowIndex))
             End Try
 
         End If
