@@ -157,6 +157,11 @@ Public Class NFacture
         Return nm
     End Function
 
+    Private Function unitF(ByVal v As Object) As Double
+        If IsNumeric(v) Then Return CDbl(v)
+        Return 1
+    End Function
+
     Private Sub DataGridView2_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView2.EditingControlShowing
         ' Each column check also compares the header text set in the designer: "val  tva" with two
         ' spaces, "val tax", "Désignation" and "Unité". Renaming a header turns off the
@@ -261,6 +266,14 @@ Public Class NFacture
             Exit Sub
         End If
 
+        Dim DSc As New FacturationDataSet
+        Dim fcc As New FacturationDataSetTableAdapters.FacturesTableAdapter
+        fcc.FillBy(DSc.Factures, Trim(Tx_nf.Text).ToString)
+        If DSc.Factures.Rows.Count > 0 Then
+            MsgBox("la facture existe déjà....", MsgBoxStyle.Exclamation, "erreur")
+            Exit Sub
+        End If
+
         ' The totals saved are the label texts, so they must have been refreshed after the last
         ' edit. Controls are locked before the inserts. A disabled grid cannot take focus, so
         ' GotFocus cannot re-enable Button1 until Bt_nouv or Bt_openFacture enables the grid
@@ -324,8 +337,8 @@ Public Class NFacture
         taNf1.FillBy(dsN.DFactures, Trim(Tx_nf.Text).ToString)
 
         For i = 0 To dsN.DFactures.Rows.Count - 1
-            ' Grid columns are filled from DFactures positions. Montant is recomputed as PU × Qte
-            ' (items 3 and 2), and the stored amount in item 4 is not read.
+            ' Grid columns are filled from DFactures positions. Montant is the stored amount in
+            ' item 4, so any Unité multiplier is kept.
             DataGridView2.Rows.Add(
             i + 1,
             dsN.DFactures.Rows(i).Item(1),
@@ -336,7 +349,7 @@ Public Class NFacture
             dsN.DFactures.Rows(i).Item(2),
             dsN.DFactures.Rows(i).Item(5),
             dsN.DFactures.Rows(i).Item(3),
-            Double.Parse(dsN.DFactures.Rows(i).Item(3)) * Double.Parse(dsN.DFactures.Rows(i).Item(2)))
+            dsN.DFactures.Rows(i).Item(4))
         Next
 
         ' A stored stamp other than 0 ticks and shows CheckBox1. This runs before ComboBox2 is
@@ -372,9 +385,10 @@ Public Class NFacture
         ComboBox1.SelectedValue = dsN.Factures.Rows(0).Item(3)
         ' These labels are written after the combo and checkbox assignments, whose handlers
         ' recompute totals from the grid. Writing them last keeps the stored figures on screen.
-        ' TTC here is HT + stamp + TVA.
+        ' TTC here is HT + stamp + TVA + the duty of item 11, which Lb_mtax shows again.
         Lb_sommeht.Text = FormatNumber(dsN.Factures.Rows(0).Item(2))
-        Lb_sommettc.Text = FormatNumber(dsN.Factures.Rows(0).Item(2) + dsN.Factures.Rows(0).Item(5) + dsN.Factures.Rows(0).Item(4))
+        Lb_sommettc.Text = FormatNumber(dsN.Factures.Rows(0).Item(2) + dsN.Factures.Rows(0).Item(5) + dsN.Factures.Rows(0).Item(4) + dsN.Factures.Rows(0).Item(11))
+        Lb_mtax.Text = FormatNumber(dsN.Factures.Rows(0).Item(11))
         Lb_sommetimbre.Text = FormatNumber(dsN.Factures.Rows(0).Item(5))
         Lb_sommetva.Text = FormatNumber(dsN.Factures.Rows(0).Item(4))
 
@@ -420,9 +434,10 @@ Public Class NFacture
             If DataGridView2.Rows(e.RowIndex).Cells(2).Value = True Then
                 If IsNumeric(DataGridView2.Rows(e.RowIndex).Cells(3).Value) Then
 
-                    ' A rate below 100 is taken as a percentage and stored as a fraction, so 20
-                    ' becomes 0.2. The totals multiply the Montant by this stored value.
-                    If DataGridView2.Rows(e.RowIndex).Cells(3).Value < 100 Then
+                    ' A rate from 1 to below 100 is taken as a percentage and stored as a fraction,
+                    ' so 20 becomes 0.2; a rate below 1 is kept as already converted. The totals
+                    ' multiply the Montant by this stored value.
+                    If DataGridView2.Rows(e.RowIndex).Cells(3).Value >= 1 And DataGridView2.Rows(e.RowIndex).Cells(3).Value < 100 Then
                         DataGridView2.Rows(e.RowIndex).Cells(3).Value = DataGridView2.Rows(e.RowIndex).Cells(3).Value / 100
                     End If
 
@@ -500,13 +515,13 @@ Public Class NFacture
                     ElseIf DataGridView2.Rows(i).Cells(2).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(3).Value) Then
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
-                    ' The extra tax is not a share of Montant. It is Qte × rate × the Unité cell,
-                    ' using My.Settings.tax when the rate cell is not numeric. Example: Qte 4,
-                    ' rate 5 and Unité 2 add 40.
+                    ' The extra tax is not a share of Montant. It is Qte × rate × the Unité cell
+                    ' when numeric, else 1, using My.Settings.tax when the rate cell is not
+                    ' numeric. Example: Qte 4, rate 5 and Unité 2 add 40.
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     End If
                     ' The new-row placeholder at the end of the grid has empty cells and adds 0
                     ' here.
@@ -609,9 +624,9 @@ Public Class NFacture
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     End If
                     som += DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -700,9 +715,9 @@ Public Class NFacture
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     End If
                     som += DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -791,9 +806,9 @@ Public Class NFacture
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     End If
                     som += DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -880,9 +895,9 @@ Public Class NFacture
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value * DataGridView2.Rows(i).Cells(6).Value
+                        somtax += My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value) * DataGridView2.Rows(i).Cells(6).Value
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value * DataGridView2.Rows(i).Cells(6).Value
+                        somtax += DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value) * DataGridView2.Rows(i).Cells(6).Value
                     End If
                     som += DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -994,9 +1009,9 @@ Public Class NFacture
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     End If
                     som += DataGridView2.Rows(i).Cells(9).Value
                 Next
@@ -1314,9 +1329,9 @@ Public Class NFacture
                         somtva += DataGridView2.Rows(i).Cells(9).Value * DataGridView2.Rows(i).Cells(3).Value
                     End If
                     If DataGridView2.Rows(i).Cells(4).Value = True And Not (IsNumeric(DataGridView2.Rows(i).Cells(5).Value)) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * My.Settings.tax * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     ElseIf DataGridView2.Rows(i).Cells(4).Value = True And IsNumeric(DataGridView2.Rows(i).Cells(5).Value) Then
-                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * DataGridView2.Rows(i).Cells(7).Value
+                        somtax += DataGridView2.Rows(i).Cells(6).Value * DataGridView2.Rows(i).Cells(5).Value * unitF(DataGridView2.Rows(i).Cells(7).Value)
                     End If
                     som += DataGridView2.Rows(i).Cells(9).Value
                 Next
