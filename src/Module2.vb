@@ -57,7 +57,7 @@ Public Class nbtolaterDj
         Place(4, 2) = " بليونين "      'Billions
         Place(4, 3) = " بلايين "      'Billions
         Place(5, 1) = " تريليون "      'Trillions
-        Place(5, 2) = " تريليون "      'Trillions
+        Place(5, 2) = " تريليونين "      'Trillions
         Place(5, 3) = " تريليون "      'Trillions
 
         MyNumber = Convert.ToString(MyNumber)
@@ -430,7 +430,7 @@ Public Class nbtolaterliral
         Place(4, 2) = " بليونين "      'Billions
         Place(4, 3) = " بلايين "      'Billions
         Place(5, 1) = " تريليون "      'Trillions
-        Place(5, 2) = " تريليون "      'Trillions
+        Place(5, 2) = " تريليونين "      'Trillions
         Place(5, 3) = " تريليون "      'Trillions
 
         MyNumber = Convert.ToString(MyNumber)

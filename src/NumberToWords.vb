@@ -60,7 +60,7 @@ Public Class NumberToWords
         PlaceWords(4, 3) = " بلايين "
 
         PlaceWords(5, 1) = " تريليون "
-        PlaceWords(5, 2) = " تريليون "
+        PlaceWords(5, 2) = " تريليونين "
         PlaceWords(5, 3) = " تريليون "
 
 

@@ -33,7 +33,7 @@ Public Class nbtolaterder
         Dim placeValue(9, 3) As String
         ' Row 1 is never set, so the units group gets no scale word. Rows 2 to 5 are thousands up
         ' to trillions.
-        placeValue(2, 1) = " ألف " : placeValue(2, 2) = " ألفين " : placeValue(2, 3) = " آلاف " : placeValue(3, 1) = " مليون " : placeValue(3, 2) = " مليونين " : placeValue(3, 3) = " ملايين " : placeValue(4, 1) = " بليون " : placeValue(4, 2) = " بليونين " : placeValue(4, 3) = " بلايين " : placeValue(5, 1) = " تريليون " : placeValue(5, 2) = " تريليون " : placeValue(5, 3) = " تريليون "
+        placeValue(2, 1) = " ألف " : placeValue(2, 2) = " ألفين " : placeValue(2, 3) = " آلاف " : placeValue(3, 1) = " مليون " : placeValue(3, 2) = " مليونين " : placeValue(3, 3) = " ملايين " : placeValue(4, 1) = " بليون " : placeValue(4, 2) = " بليونين " : placeValue(4, 3) = " بلايين " : placeValue(5, 1) = " تريليون " : placeValue(5, 2) = " تريليونين " : placeValue(5, 3) = " تريليون "
         MyNumber = CStr(MyNumber)
         Dp = InStr(MyNumber, ".") ' Find decimal place.
         If Dp > 0 Then ' Convert decimal places.
