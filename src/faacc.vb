@@ -35,8 +35,12 @@ Public Class faacc
             Directory.CreateDirectory(writableFolder)
         End If
         ' This overwrites the previous backup on every close, so the backup holds the installed
-        ' database as it was last left.
-        My.Computer.FileSystem.CopyFile(Path.Combine(My.Application.Info.DirectoryPath, "Facturation.sdf"), Path.Combine(writableFolder, "Facturation.sdf"), True)
+        ' database as it was last left. A failed copy is ignored so the close can go on.
+        Try
+            My.Computer.FileSystem.CopyFile(Path.Combine(My.Application.Info.DirectoryPath, "Facturation.sdf"), Path.Combine(writableFolder, "Facturation.sdf"), True)
+        Catch ex As Exception
+
+        End Try
 
         ' To close entre windows.
         entre.Close()
