@@ -3,6 +3,11 @@ Imports System.IO
 Public Class Parar
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        Dim tva As Single
+        If Not Single.TryParse(Tx_tva.Text, tva) Then
+            MsgBox("قيمة رقمية غير صالحة", MsgBoxStyle.Critical, "خطأ")
+            Exit Sub
+        End If
         'recuperer les donnees
         My.Settings.Addresse = Tx_adres.Text
         My.Settings.AI = Tx_aimpo.Text
@@ -13,10 +18,9 @@ Public Class Parar
         My.Settings.rs = Tx_rs.Text
         My.Settings.Tel = Tx_tel.Text
         My.Settings.Lacation = Tx_location.Text
-        ' CSng throws on empty or non-numeric text before Save runs, so no setting is written. It
-        ' parses with the current culture, the same one the Load handler uses when showing the
-        ' value.
-        My.Settings.tva = CSng(Tx_tva.Text)
+        ' The rate was parsed above with the current culture, the same one the Load handler uses
+        ' when showing the value, before any setting changes.
+        My.Settings.tva = tva
         My.Settings.Activite = T_activité.Text
         My.Settings.currency = Cb_curr.Text.ToString
         My.Settings.curencyc = Cb_cc.Text.ToString
