@@ -22,8 +22,7 @@ Public Class HitoriqueBon
     End Function
     ''' <summary>
     ''' Runs on every keystroke and queries the database each time. The report only changes when the
-    ''' typed number finds a voucher header. Any exception is swallowed, so the viewer keeps the
-    ''' last report.
+    ''' typed number finds a voucher header. Any exception is shown in a message.
     ''' </summary>
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
         Try
@@ -55,7 +54,7 @@ Public Class HitoriqueBon
                 Dim cl As New DataSetDEvisTableAdapters.ClientTableAdapter
 
                 ' Rows(0) on the filled Client table is used as this voucher's customer. If no row
-                ' comes back, the exception ends the handler silently.
+                ' comes back, the exception ends the handler with a message.
                 cl.FillBy(ds2.Client, ds.HDevis.Rows(0).Item(2))
 
                 ds2.DataTable1.AddDataTable1Row(TextBox1.Text, CDate(ds.HDevis.Rows(0).Item(1)).Date, ds2.Client.Rows(0).Item(0), ds.HDevis.Rows(0).Item(4), ds.HDevis.Rows(0).Item(3), "", My.Settings.rs, My.Settings.Addresse & " " & My.Settings.Tel)
@@ -64,14 +63,19 @@ Public Class HitoriqueBon
                 Dim report As New A5CrystalBonPour
 
                 report.SetDataSource(ds2)
+                Dim oldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
                 CrystalReportViewer1.ReportSource = report
+                If oldReport IsNot Nothing Then
+                    oldReport.Close()
+                    oldReport.Dispose()
+                End If
                 report.SetParameterValue("telc", "")
                 report.SetParameterValue("mtel", My.Settings.Tel)
                 report.SetParameterValue("mad", My.Settings.Addresse)
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
