@@ -81,6 +81,24 @@ Public Class HistoryTests
     End Sub
 
     <Fact>
+    Public Sub BothHistoriesDeleteAnInvoiceWhoseNumberHasAHyphen()
+        StoreInvoice("FA-1/2026", #3/30/2026#, "1", 100)
+        StoreInvoice("FA-2/2026", #3/30/2026#, "1", 200)
+        Dim french As New Historiue()
+        Dim arabic As New HistoriqA()
+        french.Show()
+        arabic.Show()
+        Screens.Click(french.TreeView1.Nodes.Cast(Of TreeNode)().First(Function(node) node.Text.StartsWith("FA-1/")))
+        Screens.Run(AddressOf french.SupprimerToolStripMenuItem.PerformClick)
+        Screens.Click(arabic.TreeView1.Nodes.Cast(Of TreeNode)().First(Function(node) node.Text.StartsWith("FA-2/")))
+        Screens.Run(AddressOf arabic.SupprimerToolStripMenuItem.PerformClick)
+
+        Assert.Equal(0L, TestDatabase.Scalar("SELECT COUNT(*) FROM Factures WHERE id LIKE 'FA-%'"))
+        Assert.DoesNotContain("FA-1/2026", Numbers(french.TreeView1))
+        Assert.DoesNotContain("FA-2/2026", Numbers(arabic.TreeView1))
+    End Sub
+
+    <Fact>
     Public Sub TheArabicHistoryShowsOneCopyOfATypedNumber()
         Dim screen As New HistoriqA()
         screen.Show()

@@ -134,6 +134,61 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub AReopenedInvoiceShowsItsStoredAmountAndDutyAndIsNotSavedTwice()
+        ' A line of 4 × 100 in units of 3 (amount 1200), VAT 228 and duty 40.
+        Call New FacturesTableAdapter().Insert("005/" & Year, Now.Date, 1200, "1", "228", "0", 0, "Chèque", "C-1", Now.Date, "", "40")
+        Call New DFacturesTableAdapter().Insert("005/" & Year, "Gaz", 4, 100, 1200, "3", True, True, "0.19", "")
+        Dim french As New NFacture()
+        french.Show()
+        french.Tx_nf.Text = "005/" & Year
+        french.Bt_openFacture.PerformClick()
+        Dim arabic As New nfa()
+        arabic.Show()
+        arabic.Tx_nf.Text = "005/" & Year
+        arabic.Bt_openFacture.PerformClick()
+        For Each shown In {(french.DataGridView2, french.Lb_mtax, french.Lb_sommettc), (arabic.DataGridView2, arabic.Lb_mtax, arabic.Lb_sommettc)}
+            Screens.Focus(shown.Item1)
+            Assert.Equal(1200.0, CDbl(shown.Item1.Rows(0).Cells(9).Value))
+            Assert.Equal(FormatNumber(40), shown.Item2.Text)
+            Assert.Equal(FormatNumber(1468), shown.Item3.Text)
+        Next
+        ' Under Mono the reopened invoice's client is not shown, and the Arabic screen names its
+        ' payment modes in Arabic; both are picked again.
+        french.ComboBox1.SelectedValue = 1
+        arabic.ComboBox1.SelectedValue = 1
+        arabic.ComboBox2.SelectedItem = "صك بنكي"
+
+        Assert.Equal({"la facture existe déjà...."}, Screens.Run(AddressOf french.Button1.PerformClick).Messages)
+        Assert.Equal({"الفاتورة موجودة"}, Screens.Run(AddressOf arabic.Button1.PerformClick).Messages)
+        Assert.Equal(1L, TestDatabase.Scalar("SELECT COUNT(*) FROM DFactures"))
+    End Sub
+
+    <Fact>
+    Public Sub TheGridZeroesALineWithATextPriceAndCountsATextUnitAsOneInTheDuty()
+        TestDatabase.Execute(TestDatabase.Path, "INSERT INTO Client (RS) VALUES ('Beta')")
+        Dim screen As New NFacture()
+        screen.Show()
+        screen.ComboBox1.SelectedValue = 2
+        GetType(Control).GetMethod("OnMouseHover", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.ComboBox1, {EventArgs.Empty})
+        Dim grid = screen.DataGridView2
+        AddLine(grid, 0, "Papier", False, 2, 500)
+        Screens.Enter(grid, 0, 8, "abc")
+        Dim amountOfTextPrice = grid.Rows(0).Cells(9).Value
+        Dim totalOfTextPrice = screen.Lb_sommeht.Text
+        AddLine(grid, 1, "Gaz", False, 4, 100)
+        Screens.Enter(grid, 1, 7, "kg")
+        Screens.Enter(grid, 1, 4, True)
+        Screens.Enter(grid, 1, 5, "5")
+        Screens.Enter(grid, 1, 6, 4)
+
+        Assert.Equal(2, CInt(screen.ComboBox1.SelectedValue))
+        Assert.Equal(0.0, CDbl(amountOfTextPrice))
+        Assert.Equal(FormatNumber(0), totalOfTextPrice)
+        Assert.Equal(400.0, CDbl(grid.Rows(1).Cells(9).Value))
+        Assert.Equal(FormatNumber(20), screen.Lb_mtax.Text)
+    End Sub
+
+    <Fact>
     Public Sub ThePrintedInvoiceHoldsTheCompanyInvoiceClientLinesTotalsAndWords()
         MySettings.Default.rs = "Imprimerie du Port"
         StoreInvoice("004/" & Year)
@@ -195,6 +250,10 @@ Public Class InvoiceTests
         Screens.Enter(screen.DataGridView2, 0, 8, "1000")
 
         Assert.Equal(0.09, CDbl(screen.DataGridView2.Rows(0).Cells(3).Value), 6)
+        Assert.Equal(FormatNumber(90), screen.Lb_sommetva.Text)
+        ' Leaving the converted rate again keeps it.
+        Screens.Enter(screen.DataGridView2, 0, 3, "0.09")
+        Screens.Enter(screen.DataGridView2, 0, 8, "1000")
         Assert.Equal(FormatNumber(90), screen.Lb_sommetva.Text)
     End Sub
 

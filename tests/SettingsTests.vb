@@ -48,6 +48,23 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyRateIsRefusedAndNoSettingChanges()
+        MySettings.Default.rs = "Imprimerie du Port"
+        Dim french As New Parametre()
+        Dim arabic As New Parar()
+        french.Show()
+        arabic.Show()
+        french.Tx_rs.Text = "Autre"
+        french.Tx_tva.Text = ""
+        arabic.Tx_rs.Text = "Autre"
+        arabic.Tx_tva.Text = ""
+
+        Assert.Equal({"Valeur numérique invalide"}, Screens.Run(AddressOf french.Button1.PerformClick).Messages)
+        Assert.Equal({"قيمة رقمية غير صالحة"}, Screens.Run(AddressOf arabic.Button1.PerformClick).Messages)
+        Assert.Equal("Imprimerie du Port", MySettings.Default.rs)
+    End Sub
+
+    <Fact>
     Public Sub AStoredLogoIsReplacedAndShownAgainAndOnThePrintedInvoice()
         Dim french As New Parametre()
         french.Show()

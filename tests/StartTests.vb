@@ -61,6 +61,21 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TheMainWindowsCloseEvenWhenTheDatabaseCannotBeCopied()
+        Dim french As New Accueil()
+        Dim arabic As New faacc()
+        french.Show()
+        arabic.Show()
+        IO.File.Delete(TestDatabase.Path)
+
+        french.Close()
+        arabic.Close()
+
+        Assert.True(french.IsDisposed)
+        Assert.True(arabic.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub AClientAddedInTheListIsSaved()
         Dim clients As New ajouterncl()
         clients.Show()
