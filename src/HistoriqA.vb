@@ -360,9 +360,8 @@ Public Class HistoriqA
         numfc = Trim(Split(myNode.Text, " -- ")(0))
         Dim m As String
         m = MsgBox("تريد حدف الفاتورة رقم " & numfc, MsgBoxStyle.Question Or MsgBoxStyle.OkCancel, "حدف")
-        ' MsgBox returns MsgBoxResult.Ok, which is 1, for OK. Cancel leaves the database and the
-        ' list untouched.
-        If m = 1 Then
+        ' Cancel leaves the database and the list untouched.
+        If m = MsgBoxResult.Ok Then
             Dim FacturesTableAdapter As New FacturationDataSetTableAdapters.FacturesTableAdapter
             Dim DFacturesTableAdapter As New FacturationDataSetTableAdapters.DFacturesTableAdapter
             FacturesTableAdapter.DeleteQuery(numfc)

@@ -372,9 +372,8 @@ Public Class Historiue
         ' reads.
         r = Trim(Split(y.Text, " -- ")(0))
         sd = MsgBox("voulez vous supprimé la facture N° : " & r, vbQuestion Or vbOKCancel, "suppression")
-        ' MsgBox returns OK as 1 and Cancel as 2. The result is held as a string and compared with
-        ' 1.
-        If sd = 1 Then
+        ' The result is held as a string and compared with MsgBoxResult.Ok.
+        If sd = MsgBoxResult.Ok Then
             Dim fa As New FacturationDataSetTableAdapters.FacturesTableAdapter
             Dim dfa As New FacturationDataSetTableAdapters.DFacturesTableAdapter
             ' The invoice and its lines are removed by two separate calls. If the second call

@@ -268,7 +268,7 @@ Public Class NFacture
 
         Dim DSc As New FacturationDataSet
         Dim fcc As New FacturationDataSetTableAdapters.FacturesTableAdapter
-        fcc.FillBy(DSc.Factures, Trim(Tx_nf.Text).ToString)
+        fcc.FillBy(DSc.Factures, Trim(Tx_nf.Text))
         If DSc.Factures.Rows.Count > 0 Then
             MsgBox("la facture existe déjà....", MsgBoxStyle.Exclamation, "erreur")
             Exit Sub

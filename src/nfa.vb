@@ -238,7 +238,7 @@ Public Class nfa
 
         Dim DSc As New FacturationDataSet
         Dim fcc As New FacturationDataSetTableAdapters.FacturesTableAdapter
-        fcc.FillBy(DSc.Factures, Trim(Me.Tx_nf.Text).ToString)
+        fcc.FillBy(DSc.Factures, Trim(Me.Tx_nf.Text))
         If DSc.Factures.Rows.Count > 0 Then
             MsgBox("الفاتورة موجودة", MsgBoxStyle.Exclamation, "خطأ")
             Return
