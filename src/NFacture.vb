@@ -157,11 +157,6 @@ Public Class NFacture
         Return nm
     End Function
 
-    Private Function unitF(ByVal v As Object) As Double
-        If IsNumeric(v) Then Return CDbl(v)
-        Return 1
-    End Function
-
     Private Sub DataGridView2_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView2.EditingControlShowing
         ' Each column check also compares the header text set in the designer: "val  tva" with two
         ' spaces, "val tax", "Désignation" and "Unité". Renaming a header turns off the

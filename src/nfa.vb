@@ -114,11 +114,6 @@ Public Class nfa
         Return liste3
     End Function
 
-    Private Function unitF(ByVal v As Object) As Double
-        If IsNumeric(v) Then Return CDbl(v)
-        Return 1
-    End Function
-
     ''' <summary>
     ''' Autocomplete is attached only when both the column index and its header text match. Moving
     ''' or renaming a column drops its suggestions without any error.
