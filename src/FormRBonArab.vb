@@ -78,12 +78,7 @@ Public Class FormRBonArab
                 Dim rport As CrystalDecisions.CrystalReports.Engine.ReportDocument
                 rport = New arab_A5CrystalBonPour
                 rport.SetDataSource(ds2)
-                Dim oldRport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                CrystalReportViewer1.ReportSource = rport
-                If oldRport IsNot Nothing Then
-                    oldRport.Close()
-                    oldRport.Dispose()
-                End If
+                ReplaceReport(CrystalReportViewer1, rport)
                 rport.SetParameterValue("telc", "")
                 rport.SetParameterValue("mtel", My.Settings.Tel)
                 rport.SetParameterValue("mad", My.Settings.Addresse)

@@ -63,12 +63,7 @@ Public Class HitoriqueBon
                 Dim report As New A5CrystalBonPour
 
                 report.SetDataSource(ds2)
-                Dim oldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                CrystalReportViewer1.ReportSource = report
-                If oldReport IsNot Nothing Then
-                    oldReport.Close()
-                    oldReport.Dispose()
-                End If
+                ReplaceReport(CrystalReportViewer1, report)
                 report.SetParameterValue("telc", "")
                 report.SetParameterValue("mtel", My.Settings.Tel)
                 report.SetParameterValue("mad", My.Settings.Addresse)

@@ -5,6 +5,18 @@ Module Module1
     ''' The factor of an invoice line's Unité cell in its duty: the cell's number, or 1 for a text
     ''' or empty unit.
     ''' </summary>
+    ''' <summary>
+    ''' Shows report in viewer, then closes and disposes the report it replaces.
+    ''' </summary>
+    Public Sub ReplaceReport(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal report As CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Dim oldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(viewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        viewer.ReportSource = report
+        If oldReport IsNot Nothing Then
+            oldReport.Close()
+            oldReport.Dispose()
+        End If
+    End Sub
+
     Public Function unitF(ByVal v As Object) As Double
         If IsNumeric(v) Then Return CDbl(v)
         Return 1

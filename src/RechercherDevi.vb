@@ -142,12 +142,7 @@ Public Class RechercherDevi
                 ' Parameter values are set on the report object itself, after it is attached to
                 ' the viewer.
                 cr.SetDataSource(baisDD)
-                Dim oldReport As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-                CrystalReportViewer1.ReportSource = cr
-                If oldReport IsNot Nothing Then
-                    oldReport.Close()
-                    oldReport.Dispose()
-                End If
+                ReplaceReport(CrystalReportViewer1, cr)
                 ' The amount is formatted with two decimals and no digit grouping before it is
                 ' turned into words, so 1234.5 is passed as "1234.50".
                 cr.SetParameterValue("ml", toLeter.NbEnLettres(FormatNumber(baisD.HDevis.Rows(0)(4), 2, , , TriState.False), My.Settings.currency, My.Settings.curencyc, 2))
