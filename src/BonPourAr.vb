@@ -375,9 +375,7 @@ Public Class BonPourAr
         Dim sel As Object = ComboBox1.SelectedValue
         Me.DataSetDEvis.Client.Clear()
         Me.ClientTableAdapter.Fill(Me.DataSetDEvis.Client)
-        If sel IsNot Nothing Then
-            ComboBox1.SelectedValue = sel
-        End If
+        If sel IsNot Nothing Then ComboBox1.SelectedValue = sel
     End Sub
 
     ''' <summary>
