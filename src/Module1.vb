@@ -2,10 +2,6 @@ Module Module1
     Public username As String
 
     ''' <summary>
-    ''' The factor of an invoice line's Unité cell in its duty: the cell's number, or 1 for a text
-    ''' or empty unit.
-    ''' </summary>
-    ''' <summary>
     ''' Shows report in viewer, then closes and disposes the report it replaces.
     ''' </summary>
     Public Sub ReplaceReport(ByVal viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer, ByVal report As CrystalDecisions.CrystalReports.Engine.ReportDocument)
@@ -17,6 +13,10 @@ Module Module1
         End If
     End Sub
 
+    ''' <summary>
+    ''' The factor of an invoice line's Unité cell in its duty: the cell's number, or 1 for a text
+    ''' or empty unit.
+    ''' </summary>
     Public Function unitF(ByVal v As Object) As Double
         If IsNumeric(v) Then Return CDbl(v)
         Return 1
