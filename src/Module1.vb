@@ -21,4 +21,14 @@ Module Module1
         If IsNumeric(v) Then Return CDbl(v)
         Return 1
     End Function
+
+    ''' <summary>
+    ''' Whether an invoice with this number is already stored, so that saving it again is refused.
+    ''' </summary>
+    Public Function FactureExiste(ByVal numero As String) As Boolean
+        Dim ds As New FacturationDataSet
+        Dim ta As New FacturationDataSetTableAdapters.FacturesTableAdapter
+        ta.FillBy(ds.Factures, numero)
+        Return ds.Factures.Rows.Count > 0
+    End Function
 End Module

@@ -261,10 +261,7 @@ Public Class NFacture
             Exit Sub
         End If
 
-        Dim DSc As New FacturationDataSet
-        Dim fcc As New FacturationDataSetTableAdapters.FacturesTableAdapter
-        fcc.FillBy(DSc.Factures, Trim(Tx_nf.Text))
-        If DSc.Factures.Rows.Count > 0 Then
+        If FactureExiste(Trim(Tx_nf.Text)) Then
             MsgBox("la facture existe déjà....", MsgBoxStyle.Exclamation, "erreur")
             Exit Sub
         End If

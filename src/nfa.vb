@@ -231,10 +231,7 @@ Public Class nfa
             Return
         End If
 
-        Dim DSc As New FacturationDataSet
-        Dim fcc As New FacturationDataSetTableAdapters.FacturesTableAdapter
-        fcc.FillBy(DSc.Factures, Trim(Me.Tx_nf.Text))
-        If DSc.Factures.Rows.Count > 0 Then
+        If FactureExiste(Trim(Me.Tx_nf.Text)) Then
             MsgBox("الفاتورة موجودة", MsgBoxStyle.Exclamation, "خطأ")
             Return
         End If
