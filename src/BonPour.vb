@@ -55,9 +55,8 @@ Public Class BonPour
                 ' equals the current year count toward the maximum. That is what restarts the
                 ' numbering each year.
                 Dim compf As Boolean = dataset.HDevis.Rows(i)("Type").ToString = "Bon Pour"
-                ' Every HDevis row, whatever its type, must hold a "/" in column 0, because the
-                ' split part is indexed before the type is checked.
-                Dim yearf As Double = Split(dataset.HDevis.Rows(i)(0), "/")(1).ToString
+                ' A number typed without "/" has an empty year part, so it never counts.
+                Dim yearf As Double = Val(Split(dataset.HDevis.Rows(i)(0) & "/", "/")(1))
                 If (compf And yearf = Now.Year) Then
                     abvn = True
                     If maxNum < Val(Split(dataset.HDevis.Rows(i)("id"), "/")(0)) Then maxNum = Val(Split(dataset.HDevis.Rows(i)("id"), "/")(0))
@@ -323,6 +322,9 @@ Public Class BonPour
             MsgBox("séléctionnez un client ...!", MsgBoxStyle.Exclamation, "erreur")
             ComboBox1.Focus()
             Exit Sub
+        ElseIf DevisExiste(Tx_nf.Text, "Bon Pour") Then
+            MsgBox("le bon existe déjà....", MsgBoxStyle.Exclamation, "erreur")
+            Exit Sub
         End If
 
         Dim i As Integer
@@ -401,7 +403,7 @@ Public Class BonPour
         Dim encTbAdapt As New DataSetDEvisTableAdapters.HDevisTableAdapter
         Dim _ej As Integer
         For _ej = 0 To DataGridView2.RowCount - 2
-            data.DataTable2.AddDataTable2Row(DataGridView2.Rows(_ej).Cells(1).Value, CDbl(DataGridView2.Rows(_ej).Cells(3).Value), CDbl(DataGridView2.Rows(_ej).Cells(5).Value), DataGridView2.Rows(_ej).Cells(4).Value, Double.Parse(DataGridView2.Rows(_ej).Cells(6).Value), CDbl(0.0))
+            data.DataTable2.AddDataTable2Row(DataGridView2.Rows(_ej).Cells(1).Value, CDbl(DataGridView2.Rows(_ej).Cells(3).Value), CDbl(DataGridView2.Rows(_ej).Cells(5).Value), DataGridView2.Rows(_ej).Cells(4).Value, CDbl(DataGridView2.Rows(_ej).Cells(6).Value), CDbl(0.0))
         Next
 
         data.DataTable1.AddDataTable1Row(Tx_nf.Text, Me.DTP_DateF.Value.Date, ComboBox1.Text, CDbl(Lb_sommettc.Text), Tx_observation.Text, "", My.Settings.rs, My.Settings.Addresse + " " + My.Settings.Tel)
@@ -415,6 +417,7 @@ Public Class BonPour
         rapp.SetDataSource(data)
         Dim showr As New FormViewRD
         showr.CrystalReportViewer1.ReportSource = rapp
+        rapp.SetParameterValue("ml", toLeter.NbEnLettres((Lb_sommettc.Text.ToString), My.Settings.currency, My.Settings.curencyc, 2))
         rapp.SetParameterValue("telc", "")
         rapp.SetParameterValue("mtel", My.Settings.Tel)
         rapp.SetParameterValue("mad", My.Settings.Addresse)
@@ -510,7 +513,8 @@ Public Class BonPour
             Me.Tx_observation.Text = data.HDevis.Rows(0)(3)
 
             Me.Lb_sommeht.Text = FormatNumber(data.HDevis.Rows(0)(4))
-            Me.Lb_sommettc.Text = FormatNumber(data.HDevis.Rows(0)(4))
+            Me.Lb_sommetva.Text = FormatNumber(data.HDevis.Rows(0)(5))
+            Me.Lb_sommettc.Text = FormatNumber(data.HDevis.Rows(0)(4) + data.HDevis.Rows(0)(5))
             data.DDevis.Clear()
             tableaydptDt.FillBy(data.DDevis, Tx_nf.Text, "Bon Pour")
 

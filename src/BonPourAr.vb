@@ -55,10 +55,8 @@ Public Class BonPourAr
         Else
 
             For i As Integer = 0 To dt.HDevis.Rows.Count - 1
-                ' And does not short-circuit, so the year part is parsed for every row, whatever
-                ' its Type. Every stored id must therefore contain a "/" followed by a number, or
-                ' Split(...)(1) throws.
-                If (dt.HDevis.Rows(i)("Type").ToString = "Bon Pour") And (CDbl((Split(dt.HDevis.Rows(i)(0), "/")(1).ToString())) = Now.Year) Then
+                ' A number typed without "/" has an empty year part, so it never counts.
+                If (dt.HDevis.Rows(i)("Type").ToString = "Bon Pour") And (Val((Split(dt.HDevis.Rows(i)(0) & "/", "/")(1))) = Now.Year) Then
                     found = True
                     ' Keeps the largest leading number among this year's rows, so gaps left by
                     ' deleted documents are not reused.
@@ -124,6 +122,8 @@ Public Class BonPourAr
         ElseIf (ComboBox1.SelectedIndex = -1) Then
             MsgBox("séléctionnez un client ...!", MsgBoxStyle.Exclamation, "erreur")
             ComboBox1.Focus()
+        ElseIf DevisExiste(Tx_nf.Text, "Bon Pour") Then
+            MsgBox("الوصل موجود", MsgBoxStyle.Exclamation, "erreur")
         Else
 
             ' RowCount - 2 stops before the placeholder row.
@@ -150,11 +150,10 @@ Public Class BonPourAr
             hda.Insert(Tx_nf.Text, DTP_DateF.Value.Date, ComboBox1.SelectedValue, Tx_observation.Text, CSng(Lb_sommeht.Text), CSng(Lb_sommetva.Text), "Bon Pour", 0)
 
             For i = 0 To DataGridView2.RowCount - 2
-                ' Double.Parse needs M filled on every line; a line whose quantity and price were
-                ' never edited has no M and throws here. The argument order differs from
-                ' AddDataTable2Row below.
-                dda.InsertQuery(Tx_nf.Text, DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(3).Value, 0, DataGridView2.Rows(i).Cells(4).Value, DataGridView2.Rows(i).Cells(2).Value, Double.Parse(DataGridView2.Rows(i).Cells(6).Value), "Bon Pour")
-                dt.DataTable2.AddDataTable2Row(DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(4).Value, Double.Parse(DataGridView2.Rows(i).Cells(6).Value), 0)
+                ' A line whose quantity and price were never edited has no M yet and is stored
+                ' as 0. The argument order differs from AddDataTable2Row below.
+                dda.InsertQuery(Tx_nf.Text, DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(3).Value, 0, DataGridView2.Rows(i).Cells(4).Value, DataGridView2.Rows(i).Cells(2).Value, CDbl(DataGridView2.Rows(i).Cells(6).Value), "Bon Pour")
+                dt.DataTable2.AddDataTable2Row(DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(4).Value, CDbl(DataGridView2.Rows(i).Cells(6).Value), 0)
             Next
 
             ' The report header takes the client's display text, not its id.
@@ -210,9 +209,9 @@ Public Class BonPourAr
         Dim ddp As New DataSetDEvisTableAdapters.DDevisTableAdapter
         Dim hADP As New DataSetDEvisTableAdapters.HDevisTableAdapter
         dt.DataTable2.Clear()
-        ' Like saving, this skips the placeholder row and needs M filled on every line.
+        ' Like saving, this skips the placeholder row and prints a line with no M yet as 0.
         For i = 0 To DataGridView2.RowCount - 2
-            dt.DataTable2.AddDataTable2Row(DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(4).Value, Double.Parse(DataGridView2.Rows(i).Cells(6).Value), 0)
+            dt.DataTable2.AddDataTable2Row(DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(4).Value, CDbl(DataGridView2.Rows(i).Cells(6).Value), 0)
         Next
 
         dt.DataTable1.Clear()
@@ -337,7 +336,8 @@ Public Class BonPourAr
             ComboBox1.SelectedValue = da.HDevis.Rows(0)(2)
             Tx_observation.Text = da.HDevis.Rows(0)(3)
             Lb_sommeht.Text = FormatNumber(da.HDevis.Rows(0)(4))
-            Lb_sommettc.Text = FormatNumber(da.HDevis.Rows(0)(4))
+            Lb_sommetva.Text = FormatNumber(da.HDevis.Rows(0)(5))
+            Lb_sommettc.Text = FormatNumber(da.HDevis.Rows(0)(4) + da.HDevis.Rows(0)(5))
             da.DDevis.Clear()
             dtp.FillBy(da.DDevis, Tx_nf.Text, "Bon Pour")
             For i As Integer = 0 To da.DDevis.Rows.Count - 1

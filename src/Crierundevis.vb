@@ -30,9 +30,8 @@ Public Class Crierundevis
             ID = "00" & Val(ligne + 1).ToString & "/" & Now.Year
         Else
             For i = 0 To DS.HDevis.Rows.Count - 1 Step 1
-                ' And does not short-circuit, so the split runs on every row whatever its Type;
-                ' every first column must hold a "/" followed by a number, or this call throws.
-                If (DS.HDevis.Rows(i)("Type").ToString = "Devis" And CDbl(Split(DS.HDevis.Rows(i).Item(0), "/")(1).ToString) = Now.Year) Then
+                ' A number typed without "/" has an empty year part, so it never counts.
+                If (DS.HDevis.Rows(i)("Type").ToString = "Devis" And Val(Split(DS.HDevis.Rows(i).Item(0) & "/", "/")(1)) = Now.Year) Then
                     disp = True
                     If (Xb < Val(Split(DS.HDevis.Rows(i).Item("id"), "/")(0))) Then
                         Xb = Val(Split(DS.HDevis.Rows(i).Item("id"), "/")(0))
@@ -300,6 +299,11 @@ Public Class Crierundevis
             Return
         End If
 
+        If DevisExiste(Tx_nf.Text, "Devis") Then
+            MsgBox("le devis existe déjà....", MsgBoxStyle.Exclamation, "erreur")
+            Return
+        End If
+
         ' RowCount - 2 leaves out the grid's trailing new row, which is never saved or printed.
         For I = 0 To DataGridView2.RowCount - 2 Step 1
             If (DataGridView2.Rows(I).Cells(1).Value = Nothing) Then
@@ -408,10 +412,9 @@ Public Class Crierundevis
         Dim Adapterhd As DataSetDEvisTableAdapters.HDevisTableAdapter = New DataSetDEvisTableAdapters.HDevisTableAdapter()
 
 
-        ' Prints the grid as it stands, saved or not. Double.Parse needs an amount in every
-        ' printed row, and an empty Montant throws.
+        ' Prints the grid as it stands, saved or not. A row with no Montant yet prints 0.
         For I = 0 To DataGridView2.RowCount - 2 Step 1
-            DS.DataTable2.AddDataTable2Row(DataGridView2.Rows(I).Cells(1).Value, DataGridView2.Rows(I).Cells(3).Value, DataGridView2.Rows(I).Cells(5).Value, DataGridView2.Rows(I).Cells(4).Value, Double.Parse(DataGridView2.Rows(I).Cells(6).Value), 0)
+            DS.DataTable2.AddDataTable2Row(DataGridView2.Rows(I).Cells(1).Value, DataGridView2.Rows(I).Cells(3).Value, DataGridView2.Rows(I).Cells(5).Value, DataGridView2.Rows(I).Cells(4).Value, CDbl(DataGridView2.Rows(I).Cells(6).Value), 0)
         Next
         DS.DataTable1.AddDataTable1Row(Tx_nf.Text, DTP_DateF.Value.Date, ComboBox1.Text, Lb_sommettc.Text, Tx_observation.Text, "", My.Settings.rs, My.Settings.Addresse & " " & My.Settings.Tel)
 
@@ -457,7 +460,8 @@ Public Class Crierundevis
         ComboBox1.SelectedValue = DS.HDevis.Rows(0)(2)
         Tx_observation.Text = DS.HDevis.Rows(0)(3)
         Lb_sommeht.Text = FormatNumber(DS.HDevis.Rows(0)(4))
-        Lb_sommettc.Text = FormatNumber(DS.HDevis.Rows(0)(4))
+        Lb_sommetva.Text = FormatNumber(DS.HDevis.Rows(0)(5))
+        Lb_sommettc.Text = FormatNumber(DS.HDevis.Rows(0)(4) + DS.HDevis.Rows(0)(5))
 
         DS.DDevis.Clear()
         Adapterdd.FillBy(DS.DDevis, Tx_nf.Text, "Devis")

@@ -50,9 +50,9 @@ Public Class DevisAr
             For i As Integer = 0 To dataset.HDevis.Rows.Count - 1
                 Dim bl, by As Boolean
                 bl = dataset.HDevis.Rows(i).Item("Type").ToString = "Devis"
-                ' Every stored id must contain "/", or indexing the split result throws. The part
-                ' after the slash is compared with the current year.
-                by = Split((dataset.HDevis.Rows(i).Item(0)), "/", -1)(1).ToString = Now().Year
+                ' The part after the slash is compared with the current year. A number typed
+                ' without "/" has an empty year part, so it never counts.
+                by = Val(Split((dataset.HDevis.Rows(i).Item(0) & "/"), "/", -1)(1)) = Now().Year
                 If (bl And by) Then
                     verifyexi = True
                     If incrInt < Val(Split((dataset.HDevis.Rows(i).Item("id")), "/", -1)(0)) Then
@@ -113,6 +113,10 @@ Public Class DevisAr
         If ComboBox1.SelectedIndex = -1 Then
             MsgBox("séléctionnez un client ...!", MsgBoxStyle.Exclamation, "erreur")
             ComboBox1.Focus()
+            Exit Sub
+        End If
+        If DevisExiste(Tx_nf.Text, "Devis") Then
+            MsgBox("الكشف موجود", MsgBoxStyle.Exclamation, "erreur")
             Exit Sub
         End If
         For i As Integer = 0 To DataGridView2.RowCount - 2
@@ -182,8 +186,7 @@ Public Class DevisAr
     End Sub
 
     ''' <summary>
-    ''' Prints the current grid without saving it. Double.Parse needs an amount on every line, and
-    ''' an empty one throws.
+    ''' Prints the current grid without saving it. A line with no amount yet prints 0.
     ''' </summary>
     Private Sub Bt_ipm_Click(sender As System.Object, e As System.EventArgs) Handles Bt_ipm.Click
         Dim dataset As New DataSetDEvis
@@ -191,7 +194,7 @@ Public Class DevisAr
         Dim DAH As New Facturation.DataSetDEvisTableAdapters.HDevisTableAdapter
         dataset.DataTable2.Clear()
         For i As Integer = 0 To DataGridView2.RowCount - 2
-            dataset.DataTable2.AddDataTable2Row(DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(4).Value, Double.Parse(DataGridView2.Rows(i).Cells(6).Value), 0)
+            dataset.DataTable2.AddDataTable2Row(DataGridView2.Rows(i).Cells(1).Value, DataGridView2.Rows(i).Cells(3).Value, DataGridView2.Rows(i).Cells(5).Value, DataGridView2.Rows(i).Cells(4).Value, CDbl(DataGridView2.Rows(i).Cells(6).Value), 0)
         Next
         dataset.DataTable1.Clear()
         dataset.DataTable1.AddDataTable1Row(Tx_nf.Text, DTP_DateF.Value.Date, ComboBox1.Text,
@@ -306,7 +309,8 @@ Public Class DevisAr
             Tx_observation.Text = CStr(dataset.HDevis.Rows(0).Item(3))
 
             Lb_sommeht.Text = FormatNumber(dataset.HDevis.Rows(0).Item(4))
-            Lb_sommettc.Text = FormatNumber(dataset.HDevis.Rows(0).Item(4))
+            Lb_sommetva.Text = FormatNumber(dataset.HDevis.Rows(0).Item(5))
+            Lb_sommettc.Text = FormatNumber(dataset.HDevis.Rows(0).Item(4) + dataset.HDevis.Rows(0).Item(5))
 
             dataset.DDevis.Clear()
             DADD.FillBy(dataset.DDevis, Tx_nf.Text, "Devis")

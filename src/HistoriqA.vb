@@ -5,10 +5,10 @@
 Public Class HistoriqA
     Dim toLeter As New NumberToWords()
     ''' <summary>
-    ''' Index of the node last clicked in TreeView1; the delete menu acts on this node. Stays 0
-    ''' until a click.
+    ''' The node last clicked in TreeView1; the delete menu acts on this node while it is still in
+    ''' the list. Nothing until a click.
     ''' </summary>
-    Dim indtv As Integer = 0
+    Dim indtv As TreeNode = Nothing
     Private Function autoComleteNFacture() As AutoCompleteStringCollection ' remplir la recherche automatique par les numeros des factures
 
 
@@ -77,9 +77,8 @@ Public Class HistoriqA
     End Sub
     Private Sub TreeView1_NodeMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
         ' NodeMouseClick also fires for the right button. Opening the context menu on a node
-        ' therefore first stores its index here and loads its copy, and the delete menu relies on
-        ' that.
-        indtv = e.Node.Index
+        ' therefore first stores it here and loads its copy, and the delete menu relies on that.
+        indtv = e.Node
         Dim dv, fc As FacturationDataSet
         Dim DFacturesTableAdapter As New FacturationDataSetTableAdapters.DFacturesTableAdapter
         dv = New FacturationDataSet
@@ -352,8 +351,10 @@ Public Class HistoriqA
     Private Sub SupprimerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupprimerToolStripMenuItem.Click
         Dim numfc As String = Nothing
         Dim myNode As TreeNode
-        ' Uses the index saved by the last node click, not the current selection.
-        myNode = Me.TreeView1.Nodes(indtv)
+        ' Uses the node saved by the last click, not the current selection. Once the list has
+        ' been rebuilt, that node is gone and nothing is deleted.
+        If Not Me.TreeView1.Nodes.Contains(indtv) Then Exit Sub
+        myNode = indtv
 
         ' The number is the text before the first " -- ", with spaces trimmed, as the click
         ' handler reads it.
@@ -370,7 +371,7 @@ Public Class HistoriqA
             MsgBox("الفاتورة رقم " & numfc & " حدفت بنجاح", MsgBoxStyle.Information, "التأكيد")
             Me.ReportViewer1.Clear()
             ' The node is removed from the list directly instead of reloading the list.
-            Me.TreeView1.Nodes.RemoveAt(indtv)
+            Me.TreeView1.Nodes.Remove(indtv)
         End If
 
     End Sub

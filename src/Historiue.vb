@@ -366,8 +366,9 @@ Public Class Historiue
         Dim r, sd As String
         Dim y As TreeNode
         r = Nothing
-        ' A node must be selected, or y is Nothing and y.Text throws.
+        ' Nothing is deleted when no node is selected, as after the list is rebuilt.
         y = TreeView1.SelectedNode
+        If y Is Nothing Then Exit Sub
         ' Takes the text before the first " -- " and trims it, the same number the click handler
         ' reads.
         r = Trim(Split(y.Text, " -- ")(0))

@@ -31,4 +31,15 @@ Module Module1
         ta.FillBy(ds.Factures, numero)
         Return ds.Factures.Rows.Count > 0
     End Function
+
+    ''' <summary>
+    ''' Whether a quote or voucher with this number and type is already stored, so that saving it
+    ''' again is refused.
+    ''' </summary>
+    Public Function DevisExiste(ByVal numero As String, ByVal type As String) As Boolean
+        Dim ds As New DataSetDEvis
+        Dim ta As New DataSetDEvisTableAdapters.HDevisTableAdapter
+        ta.FillBy(ds.HDevis, numero, type)
+        Return ds.HDevis.Rows.Count > 0
+    End Function
 End Module

@@ -45,9 +45,9 @@ Public Class NFacture
             ID = "00" & Val(old + 1).ToString & "/" & Now.Year
         Else
             For i As Integer = 0 To ds.Factures.Rows.Count - 1 'on fait une boucle sur tous les elements
-                ' Every stored number must contain "/", otherwise Split(...)(1) raises. The year
-                ' part is compared numerically with Now.Year.
-                If Split(ds.Factures.Rows(i).Item(0), "/")(1).ToString = Now.Year Then
+                ' The year part is compared numerically with Now.Year. A number typed without "/"
+                ' has an empty year part, so it never counts.
+                If Val(Split(ds.Factures.Rows(i).Item(0) & "/", "/")(1)) = Now.Year Then
                     test = True
                     If max1 < Val(Split(ds.Factures.Rows(i).Item("id"), "/")(0)) Then
                         max1 = Val(Split(ds.Factures.Rows(i).Item("id"), "/")(0))

@@ -50,9 +50,8 @@ Public Class nfa
             ID = "00" & Val(inc + 1).ToString & "/" & Now.Year
         Else
             For i = 0 To dt.Factures.Rows.Count - 1
-                ' Every stored id must contain "/" followed by a numeric year. An id without it
-                ' throws here, and no number can be computed.
-                Dim year As Double = Split(dt.Factures.Rows(i).Item(0).ToString, "/")(1).ToString
+                ' A number typed without "/" has an empty year part, so it never counts.
+                Dim year As Double = Val(Split(dt.Factures.Rows(i).Item(0).ToString & "/", "/")(1))
                 If year = Now.Year Then
                     y = True
                     ' The counter is the part before "/". Val reads its leading digits, so "012"

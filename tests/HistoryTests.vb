@@ -81,6 +81,23 @@ Public Class HistoryTests
     End Sub
 
     <Fact>
+    Public Sub BothHistoriesDeleteNothingOnceTheClickedInvoiceIsNoLongerListed()
+        Dim french As New Historiue()
+        Dim arabic As New HistoriqA()
+        french.Show()
+        arabic.Show()
+        Screens.Run(AddressOf arabic.SupprimerToolStripMenuItem.PerformClick)
+        Screens.Click(french.TreeView1.Nodes(1))
+        french.Cb_client.SelectedValue = 1
+        Screens.Run(AddressOf french.SupprimerToolStripMenuItem.PerformClick)
+        Screens.Click(arabic.TreeView1.Nodes(1))
+        arabic.Cb_client.SelectedValue = 1
+        Screens.Run(AddressOf arabic.SupprimerToolStripMenuItem.PerformClick)
+
+        Assert.Equal(3L, TestDatabase.Scalar("SELECT COUNT(*) FROM Factures"))
+    End Sub
+
+    <Fact>
     Public Sub BothHistoriesDeleteAnInvoiceWhoseNumberHasAHyphen()
         StoreInvoice("FA-1/2026", #3/30/2026#, "1", 100)
         StoreInvoice("FA-2/2026", #3/30/2026#, "1", 200)

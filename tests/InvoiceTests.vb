@@ -264,6 +264,7 @@ Public Class InvoiceTests
     Public Sub InvoiceNumbersCountOnWithinTheYear(last As String, expected As String)
         Call New FacturesTableAdapter().Insert("120/" & (Now.Year - 1), Now.Date.AddYears(-1), 1, "1", "0", "0", 0, "Autre", "", Now.Date, "", "0")
         If last <> "" Then StoreInvoice(last & "/" & Year)
+        StoreInvoice("abc")
 
         Assert.Equal(expected & "/" & Year, New NFacture().incrNF(Nothing))
         Assert.Equal(expected & "/" & Year, New nfa().incrNF(Nothing))

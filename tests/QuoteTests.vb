@@ -34,9 +34,14 @@ Public Class QuoteTests
     End Sub
 
     Private Shared Sub Store(number As String, type As String, client As Integer, designation As String, amount As Single)
-        Call New HDevisTableAdapter().Insert(number, #3/10/2026#, client, "", amount, 0, type, 0)
+        Call New HDevisTableAdapter().Insert(number, #3/10/2026#, client, "", amount, amount * 0.19F, type, 0)
         Call New DDevisTableAdapter().InsertQuery(number, designation, amount, 1, 0, "U", False, amount, type)
     End Sub
+
+    ''' <summary>The control of that name on a quote or voucher screen.</summary>
+    Private Shared Function Part(screen As Form, name As String) As Object
+        Return screen.Controls.Find(name, True).Single()
+    End Function
 
     Private Shared Function Preview(seen As Screens) As ReportDocument
         Return CType(seen.Windows.OfType(Of FormViewRD)().Single().CrystalReportViewer1.ReportSource, ReportDocument)
@@ -83,6 +88,29 @@ Public Class QuoteTests
     End Sub
 
     <Fact>
+    Public Sub AReopenedQuoteOrVoucherShowsItsTotalWithTaxAndIsNotSavedTwice()
+        Store("001/" & Year, "Devis", 1, "Papier", 100)
+        Store("001/" & Year, "Bon Pour", 1, "Encre", 30)
+        Dim totals As New List(Of String)
+        Dim messages As New List(Of String)
+        For Each screen As Form In {New Crierundevis(), New DevisAr(), New BonPour(), New BonPourAr()}
+            screen.Show()
+            Part(screen, "Bt_nouv").PerformClick()
+            Part(screen, "Tx_nf").Text = "001/" & Year
+            Part(screen, "Bt_openFacture").PerformClick()
+            totals.Add(Part(screen, "Lb_sommetva").Text & " " & Part(screen, "Lb_sommettc").Text)
+            Screens.Focus(Part(screen, "DataGridView2"))
+            messages.AddRange(Screens.Run(AddressOf Part(screen, "Button1").PerformClick).Messages)
+        Next
+
+        Dim quote = FormatNumber(19) & " " & FormatNumber(119)
+        Dim voucher = FormatNumber(5.7) & " " & FormatNumber(35.7)
+        Assert.Equal({quote, quote, voucher, voucher}, totals)
+        Assert.Equal({"le devis existe déjà....", "الكشف موجود", "le bon existe déjà....", "الوصل موجود"}, messages)
+        Assert.Equal(2L, TestDatabase.Scalar("SELECT COUNT(*) FROM DDevis"))
+    End Sub
+
+    <Fact>
     Public Sub TheArabicScreensReopenADocumentOnce()
         Store("001/" & Year, "Devis", 1, "Papier", 100)
         Store("001/" & Year, "Bon Pour", 1, "Encre", 30)
@@ -116,6 +144,20 @@ Public Class QuoteTests
     End Sub
 
     <Fact>
+    Public Sub ALineWithNoAmountYetIsPrintedAsZero()
+        Dim printed As New List(Of String)
+        For Each screen As Form In {New Crierundevis(), New DevisAr(), New BonPour(), New BonPourAr()}
+            screen.Show()
+            Part(screen, "Bt_nouv").PerformClick()
+            Screens.Enter(Part(screen, "DataGridView2"), 0, 1, "Papier")
+            Dim seen = Screens.Run(AddressOf Part(screen, "Bt_ipm").PerformClick)
+            printed.Add(CStr(Preview(seen).DataSource.Tables("DataTable2").Rows(0)("Montant")))
+        Next
+
+        Assert.Equal({"0", "0", "0", "0"}, printed)
+    End Sub
+
+    <Fact>
     Public Sub TheVoucherPrintsInA5OrFullFormat()
         Dim screen As New BonPour()
         screen.Show()
@@ -128,6 +170,7 @@ Public Class QuoteTests
         Assert.IsType(Of A5CrystalBonPour)(a5)
         Assert.IsType(Of CrystalBonPour)(full)
         Assert.Equal("Encre", full.DataSource.Tables("DataTable2").Rows(0)("Désignation"))
+        Assert.Equal("trente Dinars", full.Parameters("ml"))
     End Sub
 
     <Fact>
@@ -135,6 +178,8 @@ Public Class QuoteTests
         Store("009/" & Year, "Devis", 1, "Papier", 100)
         Store("099/" & Year, "Bon Pour", 1, "Encre", 30)
         Store("120/" & (Now.Year - 1), "Devis", 1, "Papier", 100)
+        Store("abc", "Devis", 1, "Papier", 100)
+        Store("abc", "Bon Pour", 1, "Encre", 30)
 
         Assert.Equal("010/" & Year, New Crierundevis().incrND(Nothing))
         Assert.Equal("010/" & Year, New DevisAr().incrND(Nothing))
